@@ -1,0 +1,186 @@
+''' <summary>
+''' Edits one project's airport data and its list of runways, both filtered to the current project
+''' ID.
+''' </summary>
+Public Class AirportData
+
+    Private Sub Project_CharacteristicsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Project_CharacteristicsBindingNavigatorSaveItem.Click
+        ' The bindings push text into the row only on validation, so this commits whatever the
+        ' focused box still holds before EndEdit and Update run.
+        Me.Validate()
+        Me.Project_CharacteristicsBindingSource.EndEdit()
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.Project_Characteristics)
+        Me.RWY_CharacteristicsBindingSource.EndEdit()
+        Me.RWY_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
+
+        ' Refilling after Update makes the form show what the database now holds rather than the
+        ' edited in-memory rows.
+        Me.Project_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.Project_Characteristics)
+        Me.RWY_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
+
+        ' Fill reloads the rows of every project, so the filter is set again to keep only the
+        ' current project's data in the bound controls and grid.
+        Me.Project_CharacteristicsBindingSource.Filter = "[Project ID] = " & Convert.ToString(gnumprojectID)
+        Me.RWY_CharacteristicsBindingSource.Filter = "[Project ID] = " & Convert.ToString(gnumprojectID)
+
+    End Sub
+
+    Private Sub AirportData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Project_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.Project_Characteristics)
+        Me.RWY_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
+
+        'Adds unique Project ID for new project input and sets default values for growth and Target Level of Safety.
+        If gbolNewProject = True Then
+            ' The new project row is written and reloaded at once, so it exists in the database
+            ' before any runway is tied to it.
+            Project_CharacteristicsBindingSource.AddNew()
+            Project_IDTextBox.Text = gnumprojectID
+            ' These numbers become text here and reach the row through the bindings when Validate
+            ' runs below.
+            GrowthTextBox.Text = 2.5
+            TLSTextBox.Text = 0.000001
+            Me.Validate()
+            Me.Project_CharacteristicsBindingSource.EndEdit()
+            Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.Project_Characteristics)
+            Me.Project_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.Project_Characteristics)
+            ' Cleared so that loading the form again edits this project instead of adding a second
+            ' row.
+            gbolNewProject = False
+        End If
+
+        Project_CharacteristicsBindingSource.Filter = "[Project ID] = " & Convert.ToString(gnumprojectID)
+        RWY_CharacteristicsBindingSource.Filter = "[Project ID] = " & Convert.ToString(gnumprojectID)
+
+        ToolTip1.SetToolTip(Airport_HubCheckBox, "Select this box if the airport is a hub")
+        ToolTip1.SetToolTip(Airport_Commuter_OpCheckBox, "Select this box if airport uses its own definition of commuter operations")
+        ToolTip1.SetToolTip(CategoryTextBox, "Select Landing Category for Operations (VISUAL, CAT I, CAT II, CAT III)")
+
+    End Sub
+
+    Private Sub Project_IDTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Project_IDTextBox.TextChanged
+        ' Keeps the runway list limited to the project shown in this box.
+        RWY_CharacteristicsBindingSource.Filter = "[Project ID] = " & Project_IDTextBox.Text
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub Airport_HubCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Airport_HubCheckBox.CheckedChanged
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub Airport_Commuter_OpCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Airport_Commuter_OpCheckBox.CheckedChanged
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub Airport_SignificantTerrainCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub Airport_ElevationTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Airport_ElevationTextBox.TextChanged
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub BindingNavigatorMoveNextItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveNextItem.Click
+
+    End Sub
+
+    Private Sub BindingNavigatorMovePreviousItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorMovePreviousItem.Click
+
+    End Sub
+
+    Private Sub cmdSaveRWY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveRWY.Click
+        Me.Validate()
+        ' This counts characters, so "9" is refused and "09" is accepted.
+        If RWY_IDTextBox.Text.Length < 2 Then
+            MessageBox.Show("RWY ID must have at least 2 digits.", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' The unsaved row stays pending and the boxes stay enabled, so the analyst can correct
+            ' the ID and save again.
+            RWY_IDTextBox.Text = Nothing
+            RWY_IDTextBox.Focus()
+        Else
+            Me.RWY_CharacteristicsBindingSource.EndEdit()
+            Me.RWY_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
+            Me.RWY_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
+            RWY_IDTextBox.Enabled = False
+            ASDATextBox.Enabled = False
+            LDATextBox.Enabled = False
+            CategoryTextBox.Enabled = False
+            cmdSaveRWY.Enabled = False
+        End If
+    End Sub
+
+    Private Sub cmdAddRWY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddRWY.Click
+        RWY_IDTextBox.Enabled = True
+        ASDATextBox.Enabled = True
+        LDATextBox.Enabled = True
+        CategoryTextBox.Enabled = True
+        cmdSaveRWY.Enabled = True
+        RWY_CharacteristicsBindingSource.AddNew()
+        ' Ties the new runway to the current project, since the runway list is filtered by this
+        ' ID.
+        Project_IDTextBox1.Text = gnumprojectID
+        RWY_IDTextBox.Text = Nothing
+        ASDATextBox.Text = Nothing
+        LDATextBox.Text = Nothing
+        CategoryTextBox.Text = Nothing
+        RWY_IDTextBox.Focus()
+    End Sub
+
+    Private Sub cmdDeleteRWY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteRWY.Click
+        Dim DialogResult As DialogResult = MessageBox.Show("Runway " & RWY_IDTextBox.Text & " will be permanently deleted from the project database. Continue?", "Database change", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+        If DialogResult = DialogResult.Yes Then
+            ' RemoveCurrent only marks the row deleted in the dataset; the Update below sends the
+            ' delete to the database.
+            RWY_CharacteristicsBindingSource.RemoveCurrent()
+            RWY_CharacteristicsBindingSource.EndEdit()
+            RWY_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
+            RWY_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
+        End If
+    End Sub
+
+    Private Sub cmdRSALayout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRSALayout.Click
+
+        'Saves the current value of RWY_ID
+        cmdSaveRWY.PerformClick()
+
+        'Opens RSALayout window.
+        Dim RSALayout As New RSALayout
+        RSALayout.ShowDialog(Me)
+
+    End Sub
+
+    Private Sub cmdDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDone.Click
+        ' Saves project and runway edits before closing, so leaving by Done keeps them.
+        Project_CharacteristicsBindingNavigatorSaveItem.PerformClick()
+        Me.Close()
+    End Sub
+
+    Private Sub TLSTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TLSTextBox.TextChanged
+        ' Update sends only rows already marked changed; typed text reaches the row only once the
+        ' box is validated.
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub GrowthTextBox_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GrowthTextBox.TextChanged
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub Apt_Annual_VolumeTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apt_Annual_VolumeTextBox.TextChanged
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub CategoryTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CategoryTextBox.TextChanged
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub LDATextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDATextBox.TextChanged
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub ASDATextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ASDATextBox.TextChanged
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+
+    Private Sub RWY_IDTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RWY_IDTextBox.TextChanged
+        Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
+    End Sub
+End Class

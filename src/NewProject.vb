@@ -1,0 +1,91 @@
+Imports System.IO
+Public Class NewProject
+
+    Private Sub ProjectsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProjectsBindingNavigatorSaveItem.Click
+        On Error GoTo Err
+        Me.Validate()
+        Me.ProjectsBindingSource.EndEdit()
+        Me.ProjectsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.Projects)
+        Exit Sub
+' Any update error lands here. The name gets "1" appended, so "Runway" becomes "Runway1", and
+' another "1" is added on each further failure.
+Err:    Me.ProjectsBindingSource.CancelEdit()
+        MessageBox.Show("Project name must be different than existing projects. Sugested name: " & Project_NameTextBox.Text & "1", _
+        "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Project_NameTextBox.Text = Project_NameTextBox.Text & "1"
+        File_NameTextBox.Text = " "
+    End Sub
+
+    Private Sub NewProject_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.ProjectsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.Projects)
+        Me.ProjectsBindingSource.AddNew()
+        cmdCreateProject.Enabled = False
+    End Sub
+
+
+    Private Sub cmdCreateProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCreateProject.Click
+        Dim dlgAirportData As AirportData
+        Dim strDbDirectory As String
+        Dim strDestination As String
+        strDbDirectory = Application.StartupPath & "\" & "Template - RSA Project Database.mdb"
+
+        gstrprojectfolder = Project_NameTextBox.Text
+        ' A VB string compared with Nothing is also equal to an empty string, so an empty name is
+        ' caught here.
+        If gstrprojectfolder = Nothing Then
+
+            MessageBox.Show("Please enter a project name.", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+
+            Date_FileTextBox.Text = Date.Today
+            File_NameTextBox.Text = Project_NameTextBox.Text & ".mdb"
+            ' Saving runs through the save button's handler, so its error branch also applies when
+            ' the project is created here.
+            Me.ProjectsBindingNavigatorSaveItem.PerformClick()
+
+            If Directory.Exists(Application.StartupPath & "\" & "My RSA Projects\" & gstrprojectfolder) = False Then
+
+                Directory.CreateDirectory(Application.StartupPath & "\" & "My RSA Projects\" & gstrprojectfolder)
+            End If
+
+            If Directory.Exists(Application.StartupPath & "\" & "My RSA Projects\" & gstrprojectfolder & "\" & "RSA Drawings\") = False Then
+
+                Directory.CreateDirectory(Application.StartupPath & "\" & "My RSA Projects\" & gstrprojectfolder & "\" & "RSA Drawings\")
+            End If
+
+            strDestination = Application.StartupPath & "\" & "My RSA Projects\" & gstrprojectfolder & "\" & File_NameTextBox.Text
+            gdbproject = Application.StartupPath & "\" & "My RSA Projects\" & gstrprojectfolder & "\" & File_NameTextBox.Text
+
+            ' An existing database file with the same name is overwritten.
+            File.Copy(strDbDirectory, strDestination, True)
+
+            ' The refill reloads the saved row, and moving to the last row lets the project ID be
+            ' read from it below.
+            Me.ProjectsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.Projects)
+            Me.ProjectsBindingNavigator.MoveLastItem.PerformClick()
+
+            frmMain.Text = "Runway Safety Area Probability Analysis - " & Airport_NameTextBox.Text
+            gnumprojectID = Project_IDTextBox.Text
+            gstrairportname = Airport_NameTextBox.Text
+            gbolNewProject = True
+            dlgAirportData = New AirportData
+            dlgAirportData.ShowDialog(Me)
+
+            Me.Close()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' An empty name re-enables the button and is rejected only on click.
+    ''' </summary>
+    Private Sub Project_NameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Project_NameTextBox.TextChanged
+        If Project_NameTextBox.Text.Contains(" ") Then
+
+            MessageBox.Show("Project name must not have space in between words.", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cmdCreateProject.Enabled = False
+        Else
+
+            cmdCreateProject.Enabled = True
+        End If
+    End Sub
+End Class
