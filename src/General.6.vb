@@ -1,4 +1,5 @@
 Partial Module General
+    Private Const QT As String = """"
 
     Public Sub IncProbNew()
 

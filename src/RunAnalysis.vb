@@ -96,7 +96,7 @@ Public Class RunAnalysis
 
                 adoRS = CreateObject("ADODB.Recordset")
                 SQL = "SELECT * FROM [NOD_Probabilities]"
-                adoRS.Open(SQL, adoDB, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
+                adoRS.Open(SQL, adoDB, Global.ADODB.CursorTypeEnum.adOpenForwardOnly, Global.ADODB.LockTypeEnum.adLockOptimistic)
 
                 ' Any row in NOD_Probabilities counts as existing results. The query has no runway
                 ' or project filter, so an all-runways run prompts whenever the table is
@@ -204,7 +204,7 @@ Public Class RunAnalysis
 
             adoRS = CreateObject("ADODB.Recordset")
             SQL = "SELECT * FROM [RSA_Probabilities]"
-            adoRS.Open(SQL, adoDB, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
+            adoRS.Open(SQL, adoDB, Global.ADODB.CursorTypeEnum.adOpenForwardOnly, Global.ADODB.LockTypeEnum.adLockOptimistic)
 
             If adoRS.EOF = False Then
                 result = MessageBox.Show("There are results already computed for this project. Overwrite existing results?", "Project Analysis", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -250,7 +250,7 @@ Public Class RunAnalysis
 
             adoRS = CreateObject("ADODB.Recordset")
             SQL = "SELECT * FROM [RSA_Probabilities_Risk]"
-            adoRS.Open(SQL, adoDB, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
+            adoRS.Open(SQL, adoDB, Global.ADODB.CursorTypeEnum.adOpenForwardOnly, Global.ADODB.LockTypeEnum.adLockOptimistic)
 
             If adoRS.EOF = False Then
                 result = MessageBox.Show("There are results already computed for this project. Overwrite existing results?", "Project Analysis", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
