@@ -73,7 +73,7 @@ Namespace ADODB
 
         ' The table a single-table SELECT reads, which Update and AddNew write to.
         Private Function BaseTable(ByVal sql As String) As String
-            Dim m As Match = Regex.Match(sql, "^\s*SELECT\s+(?:(?!\bFROM\b).)*\bFROM\s+(\[[^\]]+\]|`[^`]+`|\w+)\s*(?:WHERE\b|ORDER\b|;|$)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            Dim m As Match = Regex.Match(sql, "^\s*SELECT\s+(?:(?!\bFROM\b)[^()])*\bFROM\s+(\[[^\]]+\]|`[^`]+`|\w+)\s*(?:WHERE\b|ORDER\b|;|$)", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             If Not m.Success OrElse Regex.IsMatch(sql, "\b(JOIN|GROUP|DISTINCT|UNION)\b", RegexOptions.IgnoreCase) Then Return Nothing
             Dim name As String = m.Groups(1).Value.Trim("["c, "]"c, "`"c)
             Using cmd = JetSql.NewCommand(m_conn.Database, "SELECT name FROM sqlite_master WHERE type = 'table' AND name = ? COLLATE NOCASE", New Object() {name})
