@@ -26,7 +26,9 @@ Public Class frmMain
         Else
             ' Closing inside Load means the window never becomes usable. Disclaimer_Accepted is
             ' read after ShowDialog returns, so the disclaimer must set it before it closes.
-            Me.Close()
+            ' Mono ignores Close inside Load and on a disabled form, so the window is disposed
+            ' once Load has returned, which ends the program the same way.
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
         End If
 
     End Sub

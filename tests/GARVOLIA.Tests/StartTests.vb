@@ -19,6 +19,7 @@ Public Class StartTests
         WhenShown(Of Disclaimer)(Sub(f) f.cmdExit.PerformClick())
         Dim frm As New frmMain
         frm.Show()
+        Application.DoEvents()
         Assert.False(Disclaimer_Accepted)
         Assert.True(frm.IsDisposed OrElse Not frm.Visible)
     End Sub

@@ -59,7 +59,7 @@ Module TestSupport
             Dim pending = FormActions.FirstOrDefault(Function(p) p.Key Is frm.GetType())
             If pending.Key IsNot Nothing AndAlso frm.Visible Then
                 FormActions.Remove(pending)
-                pending.Value(frm)
+                pending.Value.Invoke(frm)
                 Return
             End If
         Next
