@@ -27,6 +27,8 @@ Module TestSupport
             End If
         Next
         If Directory.Exists(Path.Combine(AppFolder, "My RSA Projects")) Then Directory.Delete(Path.Combine(AppFolder, "My RSA Projects"), True)
+        ' The TableAdapters' |DataDirectory| is the program's folder, as when the program runs.
+        AppDomain.CurrentDomain.SetData("DataDirectory", AppFolder)
         gdbproject = "" : gstrprojectfolder = "" : gnumprojectID = 0 : gstrairportname = ""
         Messages.Clear() : Answers.Clear() : FormActions.Clear()
         LoadMainDatabase()
