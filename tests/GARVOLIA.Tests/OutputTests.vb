@@ -2,34 +2,29 @@ Imports Mono.Data.Sqlite
 
 Public Class OutputTests
 
-    ' Minimal project with analysis results for runways 09 and 27 (replaced by the shared analysis fixture once available).
-    Private Sub LoadAnalysedProject()
-        Dim strFolder As String = Path.Combine(AppFolder, "My RSA Projects", "Alpha")
-        Directory.CreateDirectory(strFolder)
-        File.Copy(Path.Combine(AppFolder, "Template - RSA Project Database.mdb"), Path.Combine(strFolder, "alpha.mdb"))
-        Exec(Path.Combine(AppFolder, "ZENVIREL408_main.mdb"),
-             "INSERT INTO Projects ([Project ID], [Airport Name], [Project Name], [File Name]) VALUES (1, 'Alpha Field', 'Alpha', 'alpha.mdb');" &
-             "INSERT INTO Project_Characteristics ([Project ID], Growth, TLS, Apt_Annual_Volume, Analyst, Airport_Elevation) VALUES (1, 3, 0.0000005, 10000, 'Ann', 100);" &
-             "INSERT INTO RWY_Characteristics ([Project ID], RWY_ID, ASDA, LDA, Category) VALUES (1, '09', 2000, 1900, 'C'), (1, '27', 2000, 1800, 'C');")
-        Exec(Path.Combine(strFolder, "alpha.mdb"),
-             "INSERT INTO NOD_Probabilities (NOD_ID) VALUES (1), (2), (3);" &
-             "INSERT INTO RSA_Probabilities (NOD_ID, RSA, P_LDOR, P_LDUS, P_TOOR, Total_Prob) VALUES (1, '09', 0.000001, 0.0000002, NULL, 0.0000012), (2, '09', 0.000001, 0.0000002, NULL, 0.0000006), (3, '09', NULL, NULL, 0.0000003, 0.0000003), (1, '27', 0.0000004, NULL, NULL, 0.0000004);" &
-             "INSERT INTO RSA_Probabilities_Risk SELECT NOD_ID, RSA, P_LDOR, P_LDUS, P_LDVO, P_TOOR, P_TOVO, RSA_Prob, Total_Prob / 10 FROM RSA_Probabilities;")
-        gstrprojectfolder = "Alpha" : gnumprojectID = 1 : gstrairportname = "Alpha Field"
-        gdbproject = AppFolder & "\My RSA Projects\Alpha\alpha.mdb"
+    ' The shared project (runways 09 and 27) through the program's three analysis steps.
+    Private Sub AnalyseProject()
+        Reset()
+        MakeAnalysisProject()
+        Dim frm As New RunAnalysis
+        frm.Show()
+        Answer("No")
+        frm.cmdIncProb.PerformClick()
+        frm.cmdTotProb.PerformClick()
+        frm.cmdRisk.PerformClick()
+        frm.Close()
     End Sub
 
-    Private Sub Exec(ByVal strDb As String, ByVal strSQL As String)
-        Using cn As New SqliteConnection("Data Source=" & strDb)
-            cn.Open()
-            Using cmd As New SqliteCommand(strSQL, cn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+    Private Sub MakeRunwayOutputs()
+        Dim f As New OutputRWYResults
+        f.Show()
+        f.cmdHistogram.PerformClick()
+        f.cmdHistogramRisk.PerformClick()
+        f.Close()
     End Sub
 
-    Private Function Query(ByVal strSQL As String) As Object
-        Using cn As New SqliteConnection("Data Source=" & Path.Combine(AppFolder, "ZENVIREL408_main.mdb"))
+    Private Function Query(ByVal strDb As String, ByVal strSQL As String) As Object
+        Using cn As New SqliteConnection("Data Source=" & strDb.Replace("\", "/"))
             cn.Open()
             Using cmd As New SqliteCommand(strSQL, cn)
                 Return cmd.ExecuteScalar()
@@ -37,67 +32,70 @@ Public Class OutputTests
         End Using
     End Function
 
+    Private Function Main(ByVal strSQL As String) As Object
+        Return Query(Path.Combine(AppFolder, "ZENVIREL408_main.mdb"), strSQL)
+    End Function
+
     Private Function ProjectFile(ByVal strName As String) As String
-        Return Path.Combine(AppFolder, "My RSA Projects", "Alpha", strName)
+        Return Path.Combine(AppFolder, "My RSA Projects", ProjectName, strName)
     End Function
 
     <Fact>
     Public Sub RunwayOutputsWriteHistogramWorkbooksAndRunwayResults()
-        Reset()
-        LoadAnalysedProject()
-        Dim f As New OutputRWYResults
-        f.Show()
-        f.cmdHistogram.PerformClick()
-        f.cmdHistogramRisk.PerformClick()
-        f.Close()
+        AnalyseProject()
+        MakeRunwayOutputs()
         For Each strRwy As String In {"09", "27"}
             Assert.True(File.Exists(ProjectFile("Hist RSA " & strRwy & ".xlsx")))
             Assert.True(File.Exists(ProjectFile("Hist-Risk RSA " & strRwy & ".xlsx")))
+            ' The summary sheet's mean: Total_Prob averaged over the runway's rows of each incident type.
+            For Each strInc As String In {"LDOR", "TOOR", "LDUS", "LDVO", "TOVO"}
+                Dim strWhere As String = " WHERE RSA = '" & strRwy & "' AND P_" & strInc & " IS NOT NULL"
+                Assert.Equal(CDbl(Query(gdbproject, "SELECT AVG(Total_Prob) FROM RSA_Probabilities" & strWhere)),
+                             CDbl(Main("SELECT " & strInc & "_prob FROM RWY_ProbResults WHERE RWY_ID = '" & strRwy & "'")), 15)
+                Assert.Equal(CDbl(Query(gdbproject, "SELECT AVG(Total_Prob) FROM RSA_Probabilities_Risk" & strWhere)),
+                             CDbl(Main("SELECT " & strInc & "_prob_risk FROM RWY_ProbResults WHERE RWY_ID = '" & strRwy & "'")), 15)
+                Assert.Equal(Query(gdbproject, "SELECT COUNT(*) FROM RSA_Probabilities" & strWhere), Main("SELECT " & strInc & "_NOD FROM RWY_ProbResults WHERE RWY_ID = '" & strRwy & "'"))
+            Next
         Next
-        ' Mean of Total_Prob over the runway's LDOR rows, as the summary sheet's formula gives it.
-        Assert.Equal(0.0000009, CDbl(Query("SELECT LDOR_prob FROM RWY_ProbResults WHERE [Project ID] = 1 AND RWY_ID = '09'")), 12)
-        Assert.Equal(0.00000009, CDbl(Query("SELECT LDOR_prob_risk FROM RWY_ProbResults WHERE [Project ID] = 1 AND RWY_ID = '09'")), 13)
-        Assert.Equal("Above TLS", Query("SELECT LDOR_CIAP FROM RWY_ProbResults WHERE RWY_ID = '09'"))
-        Assert.Equal(2L, Query("SELECT LDOR_NOD FROM RWY_ProbResults WHERE RWY_ID = '09'"))
-        Assert.Equal(3L, Query("SELECT Total_NOD_end FROM RWY_ProbResults WHERE RWY_ID = '09'"))
-        Assert.Equal(0.0000007, CDbl(Query("SELECT Total_prob_end FROM RWY_ProbResults WHERE RWY_ID = '09'")), 12)
-        Assert.Equal(2L, Query("SELECT COUNT(*) FROM RWY_ProbResults"))
+        Assert.Equal(CDbl(Query(gdbproject, "SELECT AVG(Total_Prob) FROM RSA_Probabilities WHERE RSA = '09' AND (P_LDOR > 0 OR P_LDUS > 0 OR P_TOOR > 0)")),
+                     CDbl(Main("SELECT Total_prob_end FROM RWY_ProbResults WHERE RWY_ID = '09'")), 15)
+        Assert.Equal("Above TLS", Main("SELECT LDOR_CIAP FROM RWY_ProbResults WHERE RWY_ID = '09'"))
+        Assert.Equal(2L, Main("SELECT COUNT(*) FROM RWY_ProbResults WHERE [Project ID] = " & gnumprojectID))
     End Sub
 
     <Fact>
     Public Sub AirportOutputWeighsTheRunwayResults()
-        Reset()
-        LoadAnalysedProject()
-        Dim f As New OutputRWYResults
-        f.Show()
-        f.cmdHistogram.PerformClick()
-        f.cmdHistogramRisk.PerformClick()
-        f.Close()
+        AnalyseProject()
+        MakeRunwayOutputs()
         Dim a As New OutputAPTResults
         a.Show()
         a.cmdAirportSummary.PerformClick()
         a.cmdAirportSummaryRisk.PerformClick()
         a.Close()
-        Assert.True(File.Exists(ProjectFile("Airport Summary - Alpha.xlsx")))
-        Assert.True(File.Exists(ProjectFile("Airport Summary-Risk - Alpha.xlsx")))
-        ' LDOR: runway 09 mean 9E-7 over 2 operations, runway 27 mean 4E-7 over 1.
-        Assert.Equal((2 * 0.0000009 + 0.0000004) / 3, CDbl(Query("SELECT LDOR_prob FROM Airport_ProbResults WHERE [Project ID] = 1")), 12)
-        Assert.Equal((2 * 0.00000009 + 0.00000004) / 3, CDbl(Query("SELECT LDOR_prob_risk FROM Airport_ProbResults WHERE [Project ID] = 1")), 13)
-        Assert.Equal(3L, Query("SELECT LDOR_NOD FROM Airport_ProbResults"))
-        Assert.Equal(1L, Query("SELECT COUNT(*) FROM Airport_ProbResults"))
+        Assert.True(File.Exists(ProjectFile("Airport Summary - " & ProjectName & ".xlsx")))
+        Assert.True(File.Exists(ProjectFile("Airport Summary-Risk - " & ProjectName & ".xlsx")))
+        ' Runway means weighed by their operations: the mean over all runways' rows of the type.
+        For Each strInc As String In {"LDOR", "TOOR", "LDUS", "LDVO", "TOVO"}
+            Assert.Equal(CDbl(Query(gdbproject, "SELECT AVG(Total_Prob) FROM RSA_Probabilities WHERE P_" & strInc & " IS NOT NULL")),
+                         CDbl(Main("SELECT " & strInc & "_prob FROM Airport_ProbResults WHERE [Project ID] = " & gnumprojectID)), 15)
+            Assert.Equal(CDbl(Query(gdbproject, "SELECT AVG(Total_Prob) FROM RSA_Probabilities_Risk WHERE P_" & strInc & " IS NOT NULL")),
+                         CDbl(Main("SELECT " & strInc & "_prob_risk FROM Airport_ProbResults WHERE [Project ID] = " & gnumprojectID)), 15)
+        Next
+        Assert.Equal(CDbl(Query(gdbproject, "SELECT AVG(Total_Prob) FROM RSA_Probabilities")), CDbl(Main("SELECT Total_prob FROM Airport_ProbResults")), 15)
+        Assert.Equal(Query(gdbproject, "SELECT COUNT(*) FROM RSA_Probabilities"), Main("SELECT Total_NOD FROM Airport_ProbResults"))
+        Assert.Equal(1L, Main("SELECT COUNT(*) FROM Airport_ProbResults"))
     End Sub
 
     <Fact>
     Public Sub AirportOutputBeforeTheRunwayOutputsStopsWithTheMessage()
-        Reset()
-        LoadAnalysedProject()
+        AnalyseProject()
         Dim a As New OutputAPTResults
         a.Show()
         a.cmdAirportSummary.PerformClick()
         a.Close()
         Assert.Contains(Messages, Function(m) m.StartsWith("Individual RWY output required.: Individual output for RWY 09 has not been created."))
-        Assert.False(File.Exists(ProjectFile("Airport Summary - Alpha.xlsx")))
-        Assert.Equal(0L, Query("SELECT COUNT(*) FROM Airport_ProbResults"))
+        Assert.False(File.Exists(ProjectFile("Airport Summary - " & ProjectName & ".xlsx")))
+        Assert.Equal(0L, Main("SELECT COUNT(*) FROM Airport_ProbResults"))
     End Sub
 
 End Class
