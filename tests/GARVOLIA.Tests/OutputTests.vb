@@ -87,6 +87,20 @@ Public Class OutputTests
     End Sub
 
     <Fact>
+    Public Sub IndividualRunwayOutputsOnlyTheChosenRunway()
+        AnalyseProject()
+        Dim f As New OutputRWYResults
+        f.Show()
+        f.RadioButton2.Checked = True
+        f.ComboBox1.SelectedIndex = 1
+        f.cmdHistogram.PerformClick()
+        f.Close()
+        Assert.True(File.Exists(ProjectFile("Hist RSA 27.xlsx")))
+        Assert.False(File.Exists(ProjectFile("Hist RSA 09.xlsx")))
+        Assert.Equal("27", Main("SELECT group_concat(RWY_ID) FROM RWY_ProbResults"))
+    End Sub
+
+    <Fact>
     Public Sub AirportOutputBeforeTheRunwayOutputsStopsWithTheMessage()
         AnalyseProject()
         Dim a As New OutputAPTResults
