@@ -5,8 +5,7 @@ Partial Module General
     ''' For each selected RSA, the overrun and undershoot drawings are opened in a hidden Excel
     ''' instance. The location model is integrated across the drawn grid, and one
     ''' RSA_Probabilities row is appended per NOD and incident type. Veer-offs use the side
-    ''' widths instead of a drawing. Afterwards CTRL_TotProb is set on the runways chosen by the
-    ''' incident-probability selection.
+    ''' widths instead of a drawing. Afterwards CTRL_TotProb is set on the runways selected.
     ''' </summary>
     Public Sub TotProbNew()
 
@@ -790,12 +789,11 @@ Partial Module General
         ' One Excel instance serves every drawing and is quit once, after the last RSA.
         adoRsRWYWidth = CreateObject("ADODB.Recordset")
 
-        ' Which runways get CTRL_TotProb set follows gbolAllRWYIncProb and gstrRWYCalcIncProb,
-        ' not the RSA selection flags used at the start.
-        If gbolAllRWYIncProb Then
+        ' CTRL_TotProb is set on the runways selected at the start.
+        If gbolAllRSATotProb Then
             strline = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID
         Else
-            strline = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID & " AND [RWY_ID] = " & Chr(34) & Replace(gstrRWYCalcIncProb, Chr(34), Chr(34) & Chr(34)) & Chr(34)
+            strline = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID & " AND [RWY_ID] = " & Chr(34) & Replace(gstrRSACalcTotProb, Chr(34), Chr(34) & Chr(34)) & Chr(34)
         End If
 
         adoRsRWYWidth.Open(strline, adoConnection, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)

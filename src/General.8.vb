@@ -910,7 +910,6 @@ nou:
 
                 'Calculated next lands vert of overruns (4 and 5) in a x dist ahd and undershoots in x dist behind threshold (4,5,6,if there*
 
-                xls.Quit()
 
                 '*******************LANDS VERTICAL OF OVERUNS: undershoot***************
 
@@ -1047,16 +1046,16 @@ nou:
 
                 recRWYProb.MoveNext()
             Loop
+            xls.Quit()
 
             r = CreateObject("ADODB.Recordset")
 
-            ' Runways here are chosen by gbolAllRWYIncProb and gstrRWYCalcIncProb, not by the
-            ' flags that chose the runways calculated above.
-            If gbolAllRWYIncProb Then
+            ' Runways here are the ones calculated above.
+            If gbolAllRSATotProb Then
                 LcRW = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID
             Else
                 LcRW = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID _
-                    & " AND [RWY_ID] = " & Chr(34) & Replace(gstrRWYCalcIncProb, Chr(34), Chr(34) & Chr(34)) & Chr(34)
+                    & " AND [RWY_ID] = " & Chr(34) & Replace(gstrRSACalcTotProb, Chr(34), Chr(34) & Chr(34)) & Chr(34)
             End If
 
             'UPGRADE_WARNING: Couldn't resolve default property of object gdbmain. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'

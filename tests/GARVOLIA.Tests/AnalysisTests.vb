@@ -50,4 +50,86 @@ Public Class AnalysisTests
         Assert.Equal(2, Query(MainDb, "SELECT * FROM RWY_Characteristics WHERE CTRL_IncProb <> 0").Rows.Count)
     End Sub
 
+    Private Function OffRSATotal(ByVal intCells As Integer) As DataTable
+        Reset()
+        MakeAnalysisProject(intCells)
+        Dim frm As New RunAnalysis
+        frm.Show()
+        RunFrequency(frm)
+        frm.RadioButton3.Checked = True
+        frm.ComboBox2.SelectedIndex = 0
+        frm.cmdTotProb.PerformClick()
+        frm.Close()
+        Return Query(gdbproject, "SELECT r.*, f.RUNWAY_ID, f.BOUND FROM RSA_Probabilities r JOIN NOD_Final f ON f.NOD_ID = r.NOD_ID")
+    End Function
+
+    <Fact>
+    Public Sub OffRSAStepOnOneRunwayWritesItsRowsAndAMoreCoveredDrawingLowersTheTotal()
+        Dim dtFew = OffRSATotal(20)
+        Dim dtMany = OffRSATotal(400)
+        Assert.NotEmpty(dtMany.Rows)
+        Assert.All(dtMany.Rows.Cast(Of DataRow), Sub(r)
+                                                      Assert.Equal("09", r("RSA"))
+                                                      Assert.False(IsDBNull(r("RSA_Prob")) OrElse IsDBNull(r("Total_Prob")))
+                                                  End Sub)
+        ' Landing overruns towards RSA 09 are the arrivals on 27.
+        Dim fnLDOR = Function(dt As DataTable) CDbl(dt.Rows.Cast(Of DataRow).Single(Function(r) Not IsDBNull(r("P_LDOR")))("Total_Prob"))
+        Assert.Equal("27", dtMany.Rows.Cast(Of DataRow).Single(Function(r) Not IsDBNull(r("P_LDOR")))("RUNWAY_ID"))
+        Assert.True(fnLDOR(dtMany) < fnLDOR(dtFew))
+        Dim dtRWY = Query(MainDb, "SELECT RWY_ID, CTRL_TotProb FROM RWY_Characteristics ORDER BY RWY_ID")
+        Assert.True(CBool(dtRWY.Rows(0)("CTRL_TotProb")))
+        Assert.False(CBool(dtRWY.Rows(1)("CTRL_TotProb")))
+    End Sub
+
+    <Fact>
+    Public Sub RiskStepForAllRunwaysWritesRowsForBothEnds()
+        Reset()
+        MakeAnalysisProject()
+        Dim frm As New RunAnalysis
+        frm.Show()
+        RunFrequency(frm)
+        frm.cmdRisk.PerformClick()
+        frm.Close()
+        Dim dtRisk = Query(gdbproject, "SELECT DISTINCT RSA FROM RSA_Probabilities_Risk WHERE Total_Prob IS NOT NULL ORDER BY RSA")
+        Assert.Equal({"09", "27"}, dtRisk.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("RSA"))).ToArray())
+        Assert.Equal(2, Query(MainDb, "SELECT * FROM RWY_Characteristics WHERE CTRL_TotProbRisk <> 0").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub VisualizingMissingDataWritesTheWorkbookListingTheUnknownAircraft()
+        Reset()
+        MakeAnalysisProject()
+        Dim frm As New RunAnalysis
+        frm.Show()
+        Answer("Yes")
+        frm.cmdIncProb.PerformClick()
+        frm.Close()
+        Dim xlApp As New Microsoft.Office.Interop.Excel.Application
+        Dim wb = xlApp.Workbooks.Open(Path.Combine(AppFolder, "My RSA Projects", ProjectName, "Missing Data.xlsx"))
+        Assert.Equal("ZZZZ", wb.Worksheets(1).Range("A2").Value)
+        Assert.Equal("All dates in NOD have weather conditions recorded.", wb.Worksheets(2).Range("A1").Value)
+        xlApp.Quit()
+    End Sub
+
+    <Theory>
+    <InlineData("DELETE FROM RWY_Characteristics", "Data required: Runway characteristics have not been defined for current project.")>
+    <InlineData("UPDATE RWY_Characteristics SET RSA_file_overrun = NULL WHERE RWY_ID = '27'", "Data required: RSA file for overrun missing for the following runways: 27")>
+    Public Sub RunAnalysisStopsAtTheVerificationMessage(ByVal strSQL As String, ByVal strMessage As String)
+        Reset()
+        MakeAnalysisProject()
+        Query(MainDb, strSQL)
+        Dim bolShown As Boolean = False
+        WhenShown(Of RunAnalysis)(Sub(f)
+                                      bolShown = True
+                                      f.Close()
+                                  End Sub)
+        WhenShown(Of Disclaimer)(Sub(f) f.cmdAccept.PerformClick())
+        Dim frm As New frmMain
+        frm.Show()
+        frm.RunAnalysis.PerformClick()
+        frm.Close()
+        Assert.Contains(Messages, Function(m) m.StartsWith(strMessage))
+        Assert.False(bolShown)
+    End Sub
+
 End Class
