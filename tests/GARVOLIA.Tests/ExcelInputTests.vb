@@ -1,0 +1,93 @@
+Imports Excel = Microsoft.Office.Interop.Excel
+
+Public Class ExcelInputTests
+
+    Private ReadOnly strProjectPath As String = Path.Combine(AppFolder, "My RSA Projects", "KTST")
+
+    ' A project loaded as ProjectList leaves it: folders, database copied from the template, globals.
+    Private Sub LoadProject()
+        Directory.CreateDirectory(Path.Combine(strProjectPath, "RSA Drawings"))
+        File.Copy(Path.Combine(AppFolder, "Template - RSA Project Database.mdb"), Path.Combine(strProjectPath, "KTST.mdb"))
+        gstrprojectfolder = "KTST" : gstrairportname = "Test Field" : gnumprojectID = 1
+        gdbproject = Path.Combine(strProjectPath, "KTST.mdb")
+    End Sub
+
+    ' Types the path into the file dialog the code opens next and presses its Open/Save button.
+    Private Sub PickFile(ByVal dlg As FileDialog, ByVal strFile As String)
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm As Form = Field(GetType(CommonDialog), dlg, "form")
+                                 If frm Is Nothing OrElse Not frm.Visible Then Return
+                                 tmr.Dispose()
+                                 CType(Field(GetType(FileDialog), dlg, "fileNameComboBox"), ComboBox).Text = strFile
+                                 CType(Field(GetType(FileDialog), dlg, "openSaveButton"), Button).PerformClick()
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    Private Shared Function Field(ByVal t As Type, ByVal obj As Object, ByVal strName As String) As Object
+        Return t.GetField(strName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(obj)
+    End Function
+
+    ' A workbook made from the program's input template, with the given rows under its header.
+    Private Function MakeWorkbook(ByVal strTemplate As String, ByVal strFile As String, ByVal rows As Object()()) As String
+        Dim xl As New Excel.Application
+        Dim wb As Excel.Workbook = xl.Workbooks.Open(Path.Combine(AppFolder, strTemplate))
+        For r As Integer = 0 To rows.Length - 1
+            For c As Integer = 0 To rows(r).Length - 1
+                wb.Worksheets(1).Cells(r + 2, c + 1).Value = rows(r)(c)
+            Next
+        Next
+        wb.SaveAs(Filename:=Path.Combine(strProjectPath, strFile), FileFormat:=51)
+        Return Path.Combine(strProjectPath, strFile)
+    End Function
+
+    Private Function Query(ByVal strDb As String, ByVal strSQL As String) As DataTable
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & strDb)
+            Dim dt As New DataTable
+            cn.Open()
+            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(strSQL, cn)
+                da.Fill(dt)
+            End Using
+            Return dt
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub HodWorkbookImportsIntoNodFinalAndABadRunwayStopsTheImport()
+        Reset()
+        LoadProject()
+        Dim strGood As String = MakeWorkbook("Template - HOD Input File.xltx", "hod.xlsx", {
+            New Object() {"H1", #2020-01-05 10:30:00#, "07", "A", "AB12", "B738", "Commercial", "Pax"},
+            New Object() {"H2", #2020-01-05 11:00:00#, "25R", "D", Nothing, "C172", "GA", "Local"},
+            New Object() {"H3", #2020-01-06 09:15:00#, "07", "D", "AB13", "B738", "Commercial", "Pax"}})
+        Dim strBad As String = MakeWorkbook("Template - HOD Input File.xltx", "bad.xlsx", {
+            New Object() {"B1", #2020-02-01 08:00:00#, "12", "A", "X1", "A320", "Commercial", "Pax"},
+            New Object() {"B2", #2020-02-01 09:00:00#, "7R", "A", "X2", "A320", "Commercial", "Pax"}})
+        Dim f As New ViewOperations
+        f.Show()
+
+        PickFile(f.OpenFileDialog1, strGood)
+        f.cmdImportNOD.PerformClick()
+        Dim dt As DataTable = Query(gdbproject, "SELECT USER_ID, RUNWAY_ID, acid, AIRCRAFT_TYPE FROM NOD_Final ORDER BY USER_ID")
+        Assert.Equal({"H1", "H2", "H3"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+        Assert.Equal("25R", dt.Rows(1)(1))
+        Assert.True(IsDBNull(dt.Rows(1)(2)))
+        Assert.Equal(3, f.DataGridView1.RowCount)
+        Assert.Contains("Database Update: Records have been imported into project's database.", Messages)
+
+        Answer("Yes")
+        PickFile(f.OpenFileDialog1, strBad)
+        f.cmdImportNOD.PerformClick()
+        Assert.Contains(Messages, Function(m) m.Contains("not in the required format"))
+        Assert.Equal("12", Query(gdbproject, "SELECT RUNWAY_ID FROM NOD_Final WHERE USER_ID = 'B1'").Rows(0)(0))
+        Assert.Empty(Query(gdbproject, "SELECT * FROM NOD_Final WHERE USER_ID <> 'B1' AND RUNWAY_ID IS NOT NULL").Rows)
+        Assert.Equal(2, f.DataGridView1.RowCount)
+
+        f.cmdCreateNew.PerformClick()
+        PickFile(f.OpenFileDialog1, strGood)
+        f.cmdOpen.PerformClick()
+        f.Close()
+    End Sub
+
+End Class
