@@ -90,4 +90,36 @@ Public Class ExcelInputTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub WeatherWorkbookImportsIntoClimateReplacingEarlierRecords()
+        Reset()
+        LoadProject()
+        Dim strFile As String = MakeWorkbook("Template - Weather Input File.xltx", "wx.xlsx", {
+            New Object() {#2020-01-05 10:00:00#, 10, 270, 12, 41, 2500, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 1},
+            New Object() {#2020-01-05 11:00:00#, 2.5, 250, 8, 39, Nothing, 0, 1}})
+        Dim f As New ViewWeather
+        f.Show()
+
+        PickFile(f.OpenFileDialog1, strFile)
+        f.cmdImportNOD.PerformClick()
+        Answer("Yes")
+        PickFile(f.OpenFileDialog1, strFile)
+        f.cmdImportNOD.PerformClick()
+
+        Dim dt As DataTable = Query(gdbproject, "SELECT Visibility_km, [Wind Speed_kph], Ceiling_m, Thunderstorms, Rain, Gusts FROM Climate ORDER BY [DateTime]")
+        Assert.Equal(2, dt.Rows.Count)
+        Assert.Equal({10.0, 12.0, 2500.0}, {dt.Rows(0)(0), dt.Rows(0)(1), dt.Rows(0)(2)})
+        Assert.Equal({True, False, True}, {dt.Rows(0)(3), dt.Rows(0)(4), dt.Rows(0)(5)})
+        Assert.Equal(2.5, dt.Rows(1)(0))
+        Assert.True(IsDBNull(dt.Rows(1)(2)))
+        Assert.Equal({True, False}, {dt.Rows(1)(4), dt.Rows(1)(5)})
+        Assert.Equal(2, f.DataGridView1.RowCount)
+        Assert.Contains("Database Update: Existing records have been erased.", Messages)
+
+        f.cmdCreateNew.PerformClick()
+        PickFile(f.OpenFileDialog1, strFile)
+        f.cmdOpen.PerformClick()
+        f.Close()
+    End Sub
+
 End Class
