@@ -22,6 +22,8 @@ Public Class RSALayout
         Me.RWY_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
         ' Only runways of the current project are listed in the combo box.
         Me.RWY_CharacteristicsBindingSource.Filter = "[Project ID] = " & Convert.ToString(gnumprojectID)
+        ' Mono leaves a bound combo box unselected after the list is refilled; .NET selects the current row.
+        Me.ComboBox1.SelectedIndex = Me.RWY_CharacteristicsBindingSource.Position
 
         If gdbproject = "" Then
             MessageBox.Show("Project has not been loaded. Please select a project prior to run the analysis.", "Project is required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -60,7 +62,7 @@ Public Class RSALayout
             Dim jx, mx As Integer
 
             ' Extract out file name from the full path.
-            jx = InStrRev(OpenFileDialog1.FileName, "\", , vbBinaryCompare)
+            jx = InStrRev(OpenFileDialog1.FileName, IO.Path.DirectorySeparatorChar, , vbBinaryCompare)
             ' For example, "C:\a\b\x.xlsx" gives jx = 7 and mx = 13, so Right keeps 6 characters,
             ' "x.xlsx". With no backslash, jx = 0 and the whole name is kept.
             mx = Len(OpenFileDialog1.FileName)
@@ -85,6 +87,8 @@ Public Class RSALayout
     Private Sub cmdDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDone.Click
 
         Me.Validate()
+        ' Mono's EndEdit does not pull the bound boxes' text into the row as .NET's does.
+        For Each b As Binding In Me.BindingContext(Me.RWY_CharacteristicsBindingSource).Bindings : b.WriteValue() : Next
         Me.RWY_CharacteristicsBindingSource.EndEdit()
         Me.RWY_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
 
@@ -142,7 +146,7 @@ Public Class RSALayout
             Dim jx, mx As Integer
 
             ' Extract out file name from the full path.
-            jx = InStrRev(OpenFileDialog1.FileName, "\", , vbBinaryCompare)
+            jx = InStrRev(OpenFileDialog1.FileName, IO.Path.DirectorySeparatorChar, , vbBinaryCompare)
             mx = Len(OpenFileDialog1.FileName)
 
             Me.RSA_file_undershootTextBox.Text = Microsoft.VisualBasic.Right(OpenFileDialog1.FileName, mx - jx)
@@ -183,7 +187,7 @@ Public Class RSALayout
             xlApp.Visible = True
 
             ' Extract out file name from the full path.
-            j = InStrRev(SaveFileDialog1.FileName, "\", , vbBinaryCompare)
+            j = InStrRev(SaveFileDialog1.FileName, IO.Path.DirectorySeparatorChar, , vbBinaryCompare)
             m = Len(SaveFileDialog1.FileName)
 
             ' Only the name is stored. Open Layout looks for it in the project's RSA Drawings
@@ -219,7 +223,7 @@ Public Class RSALayout
             xlApp.Visible = True
 
             ' Extract out file name from the full path.
-            j = InStrRev(SaveFileDialog1.FileName, "\", , vbBinaryCompare)
+            j = InStrRev(SaveFileDialog1.FileName, IO.Path.DirectorySeparatorChar, , vbBinaryCompare)
             m = Len(SaveFileDialog1.FileName)
 
             ' Only the name is stored. Open Layout looks for it in the project's RSA Drawings
@@ -279,6 +283,8 @@ Public Class RSALayout
         ' Pending edits are saved first because the Fill at the end reloads the table and would
         ' drop them.
         Me.Validate()
+        ' Mono's EndEdit does not pull the bound boxes' text into the row as .NET's does.
+        For Each b As Binding In Me.BindingContext(Me.RWY_CharacteristicsBindingSource).Bindings : b.WriteValue() : Next
         Me.RWY_CharacteristicsBindingSource.EndEdit()
         Me.RWY_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
 

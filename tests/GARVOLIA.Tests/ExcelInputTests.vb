@@ -122,4 +122,50 @@ Public Class ExcelInputTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub RsaLayoutMakesCopiesAndOpensDrawingsThatReadAsInExcelAndMirrorsSideWidths()
+        Reset()
+        LoadProject()
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(AppFolder, "ZENVIREL408_main.mdb"))
+            cn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO Projects ([Project ID], [Project Name], [File Name]) VALUES (1, 'KTST', 'KTST.mdb'); INSERT INTO RWY_Characteristics ([Project ID], RWY_ID, ASDA, LDA) VALUES (1, '07', 9000, 9000), (1, '25', 9000, 9000);", cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Dim strDrawings As String = Path.Combine(strProjectPath, "RSA Drawings")
+        Dim strElsewhere As String = Path.Combine(strProjectPath, "US07.xlsx")
+        File.Copy(Path.Combine(AppFolder, "Template - RSA Drawing.xlsx"), strElsewhere)
+        Dim f As New RSALayout
+        f.Show()
+
+        PickFile(f.SaveFileDialog1, Path.Combine(strDrawings, "OR07.xlsx"))
+        f.cmdNewOR.PerformClick()
+        PickFile(f.OpenFileDialog1, strElsewhere)
+        f.cmdBrowseUS.PerformClick()
+        Assert.Equal("OR07.xlsx", f.RSA_file_overrunTextBox.Text)
+        Assert.Equal("US07.xlsx", f.RSA_file_undershootTextBox.Text)
+        Assert.True(File.Exists(Path.Combine(strDrawings, "OR07.xlsx")))
+        Assert.True(File.Exists(Path.Combine(strDrawings, "US07.xlsx")))
+        f.cmdOpenOR.PerformClick()
+        f.cmdOpenUS.PerformClick()
+
+        f.Side_RSA_right_widthTextBox.Text = "150"
+        f.Side_RSA_left_widthTextBox.Text = "100"
+        f.ComboBox1.DroppedDown = True
+        f.cmdDone.PerformClick()
+        Dim dt As DataTable = Query(Path.Combine(AppFolder, "ZENVIREL408_main.mdb"), "SELECT RWY_ID, Side_RSA_right_width, Side_RSA_left_width, RSA_file_overrun, RSA_file_undershoot FROM RWY_Characteristics ORDER BY RWY_ID")
+        Assert.Equal({"07", 150.0, 100.0, "OR07.xlsx", "US07.xlsx"}, dt.Rows(0).ItemArray)
+        Assert.Equal({150.0, 100.0}, {dt.Rows(1)(2), dt.Rows(1)(1)})
+
+        ' The new drawing reads as the analysis reads it: text String, number Double, empty Nothing,
+        ' a formula its value, computed again after a cell it uses changes.
+        Dim ws = (New Excel.Application).Workbooks.Open(Path.Combine(strDrawings, "OR07.xlsx")).Worksheets(1)
+        Assert.IsType(Of String)(ws.Cells(1, 1).Value)
+        Assert.Equal(10.0, ws.Range("E4").Value)
+        Assert.Null(ws.Cells(16, 20).Value)
+        Assert.Equal(-430.0, ws.Range("T15").Value)
+        ws.Range("E4").Value = 20
+        Assert.Equal(-860.0, ws.Range("T15").Value)
+    End Sub
+
 End Class
