@@ -61,8 +61,8 @@ Public Class RSALayout
 
             Dim jx, mx As Integer
 
-            ' Extract out file name from the full path.
-            jx = InStrRev(OpenFileDialog1.FileName, IO.Path.DirectorySeparatorChar, , vbBinaryCompare)
+            ' Extract out file name from the full path. Under Mono the dialog's path may hold / as well as \.
+            jx = InStrRev(OpenFileDialog1.FileName.Replace("/", "\"), "\", , vbBinaryCompare)
             ' For example, "C:\a\b\x.xlsx" gives jx = 7 and mx = 13, so Right keeps 6 characters,
             ' "x.xlsx". With no backslash, jx = 0 and the whole name is kept.
             mx = Len(OpenFileDialog1.FileName)
@@ -146,7 +146,7 @@ Public Class RSALayout
             Dim jx, mx As Integer
 
             ' Extract out file name from the full path.
-            jx = InStrRev(OpenFileDialog1.FileName, IO.Path.DirectorySeparatorChar, , vbBinaryCompare)
+            jx = InStrRev(OpenFileDialog1.FileName.Replace("/", "\"), "\", , vbBinaryCompare)
             mx = Len(OpenFileDialog1.FileName)
 
             Me.RSA_file_undershootTextBox.Text = Microsoft.VisualBasic.Right(OpenFileDialog1.FileName, mx - jx)
@@ -187,7 +187,7 @@ Public Class RSALayout
             xlApp.Visible = True
 
             ' Extract out file name from the full path.
-            j = InStrRev(SaveFileDialog1.FileName, IO.Path.DirectorySeparatorChar, , vbBinaryCompare)
+            j = InStrRev(SaveFileDialog1.FileName.Replace("/", "\"), "\", , vbBinaryCompare)
             m = Len(SaveFileDialog1.FileName)
 
             ' Only the name is stored. Open Layout looks for it in the project's RSA Drawings
@@ -223,7 +223,7 @@ Public Class RSALayout
             xlApp.Visible = True
 
             ' Extract out file name from the full path.
-            j = InStrRev(SaveFileDialog1.FileName, IO.Path.DirectorySeparatorChar, , vbBinaryCompare)
+            j = InStrRev(SaveFileDialog1.FileName.Replace("/", "\"), "\", , vbBinaryCompare)
             m = Len(SaveFileDialog1.FileName)
 
             ' Only the name is stored. Open Layout looks for it in the project's RSA Drawings

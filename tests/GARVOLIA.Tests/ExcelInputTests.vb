@@ -138,7 +138,7 @@ Public Class ExcelInputTests
         Dim f As New RSALayout
         f.Show()
 
-        PickFile(f.SaveFileDialog1, Path.Combine(strDrawings, "OR07.xlsx"))
+        PickFile(f.SaveFileDialog1, "OR07.xlsx")
         f.cmdNewOR.PerformClick()
         PickFile(f.OpenFileDialog1, strElsewhere)
         f.cmdBrowseUS.PerformClick()
