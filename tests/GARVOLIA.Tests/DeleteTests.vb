@@ -38,20 +38,29 @@ Public Class DeleteTests
         Return numRows
     End Function
 
+    Private Function MainWindow() As frmMain
+        Reset()
+        WhenShown(Of Disclaimer)(Sub(f) f.cmdAccept.PerformClick())
+        Dim frm As frmMain = Global.GARVOLIA.My.MyProject.Forms.frmMain
+        frm.Show()
+        Return frm
+    End Function
+
+    ''' <summary>File > Delete Project on the named project; the dialog is closed if it stays open.</summary>
     Private Sub DeleteThroughMenu(ByVal frm As frmMain, ByVal strProject As String)
         WhenShown(Of Delete)(Sub(f)
                                  f.ComboBox1.SelectedIndex = f.ComboBox1.FindStringExact(strProject & " - " & strProject & " Airport")
-                                 f.BeginInvoke(New MethodInvoker(AddressOf f.cmdDeleteProject.PerformClick))
+                                 f.BeginInvoke(New MethodInvoker(Sub()
+                                                                     f.cmdDeleteProject.PerformClick()
+                                                                     If Not f.IsDisposed Then f.Close()
+                                                                 End Sub))
                              End Sub)
         frm.DeleteProject.PerformClick()
     End Sub
 
     <Fact>
     Public Sub DeletingTheLoadedProjectRemovesItsRowsAndFolderAndUnloadsIt()
-        Reset()
-        WhenShown(Of Disclaimer)(Sub(f) f.cmdAccept.PerformClick())
-        Dim frm As frmMain = Global.GARVOLIA.My.MyProject.Forms.frmMain
-        frm.Show()
+        Dim frm = MainWindow()
         Dim numAlpha = AddProject("Alpha"), numBeta = AddProject("Beta")
         WhenShown(Of ProjectList)(Sub(f)
                                       f.ComboBox1.SelectedIndex = f.ComboBox1.FindStringExact("Beta - Beta Airport")
@@ -78,21 +87,12 @@ Public Class DeleteTests
 
     <Fact>
     Public Sub DecliningTheConfirmationDeletesNothingAndKeepsTheLoadedProject()
-        Reset()
-        WhenShown(Of Disclaimer)(Sub(f) f.cmdAccept.PerformClick())
-        Dim frm As frmMain = Global.GARVOLIA.My.MyProject.Forms.frmMain
-        frm.Show()
+        Dim frm = MainWindow()
         Dim numAlpha = AddProject("Alpha")
         gnumprojectID = numAlpha : gstrprojectfolder = "Alpha"
 
         Answer("No")
-        WhenShown(Of Delete)(Sub(f)
-                                 f.BeginInvoke(New MethodInvoker(Sub()
-                                                                     f.cmdDeleteProject.PerformClick()
-                                                                     f.Close()
-                                                                 End Sub))
-                             End Sub)
-        frm.DeleteProject.PerformClick()
+        DeleteThroughMenu(frm, "Alpha")
 
         Assert.Equal(5, RowsOf(numAlpha))
         Assert.True(Directory.Exists(Path.Combine(AppFolder, "My RSA Projects", "Alpha")))
