@@ -8,8 +8,11 @@ Public Class AirportData
         ' The bindings push text into the row only on validation, so this commits whatever the
         ' focused box still holds before EndEdit and Update run.
         Me.Validate()
+        ' Mono's EndEdit does not write the bound boxes into the row as .NET's does, so they are written first (a box whose text does not parse, e.g. empty, is left out).
+        For Each b As Binding In Me.Project_CharacteristicsBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
         Me.Project_CharacteristicsBindingSource.EndEdit()
         Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.Project_Characteristics)
+        For Each b As Binding In Me.RWY_CharacteristicsBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
         Me.RWY_CharacteristicsBindingSource.EndEdit()
         Me.RWY_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
 
@@ -40,6 +43,7 @@ Public Class AirportData
             GrowthTextBox.Text = 2.5
             TLSTextBox.Text = 0.000001
             Me.Validate()
+            For Each b As Binding In Me.Project_CharacteristicsBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
             Me.Project_CharacteristicsBindingSource.EndEdit()
             Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.Project_Characteristics)
             Me.Project_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.Project_Characteristics)
@@ -97,6 +101,7 @@ Public Class AirportData
             RWY_IDTextBox.Text = Nothing
             RWY_IDTextBox.Focus()
         Else
+            For Each b As Binding In Me.RWY_CharacteristicsBindingSource.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
             Me.RWY_CharacteristicsBindingSource.EndEdit()
             Me.RWY_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
             Me.RWY_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
@@ -146,6 +151,11 @@ Public Class AirportData
         Dim RSALayout As New RSALayout
         RSALayout.ShowDialog(Me)
 
+    End Sub
+
+    Private Sub AirportData_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono validates every bound box before closing and refuses an empty number; .NET closes a dialog without that check.
+        e.Cancel = False
     End Sub
 
     Private Sub cmdDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDone.Click

@@ -4,6 +4,8 @@ Public Class NewProject
     Private Sub ProjectsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProjectsBindingNavigatorSaveItem.Click
         On Error GoTo Err
         Me.Validate()
+        ' Mono's EndEdit does not write the bound boxes into the row as .NET's does, so they are written first.
+        For Each b As Binding In Me.ProjectsBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Me.ProjectsBindingSource.EndEdit()
         Me.ProjectsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.Projects)
         Exit Sub

@@ -5,6 +5,8 @@ Public Class SaveAs
         On Error GoTo Errhandler
 
         Me.Validate()
+        ' Mono's EndEdit does not write the bound boxes into the row as .NET's does, so they are written first.
+        For Each b As Binding In Me.ProjectsBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Me.ProjectsBindingSource.EndEdit()
         Me.ProjectsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.Projects)
         Exit Sub
