@@ -14,6 +14,11 @@ Public Class ProjectTests
         End Using
     End Function
 
+    ''' <summary>Runs the steps from the form's own message loop, so the message boxes they raise get answered.</summary>
+    Private Sub Later(ByVal frm As Form, ByVal act As Action)
+        frm.BeginInvoke(act)
+    End Sub
+
     ''' <summary>File > New Project through the form; Airport Characteristics, opened by it, runs the action and is closed with Done.</summary>
     Private Sub CreateProject(ByVal strName As String, ByVal strAirport As String, Optional ByVal actAirport As Action(Of AirportData) = Nothing)
         Dim f As New NewProject
@@ -21,10 +26,10 @@ Public Class ProjectTests
         f.Project_NameTextBox.Text = strName
         f.Airport_NameTextBox.Text = strAirport
         f.Airport_CodeTextBox.Text = "ZZZ"
-        WhenShown(Of AirportData)(Sub(a)
-                                      If actAirport IsNot Nothing Then actAirport(a)
-                                      a.cmdDone.PerformClick()
-                                  End Sub)
+        WhenShown(Of AirportData)(Sub(a) Later(a, Sub()
+                                                        If actAirport IsNot Nothing Then actAirport(a)
+                                                        a.cmdDone.PerformClick()
+                                                    End Sub))
         f.cmdCreateProject.PerformClick()
     End Sub
 
@@ -45,6 +50,37 @@ Public Class ProjectTests
         Assert.Contains("Database requirement: Project name must not have space in between words.", Messages)
         Assert.False(f.cmdCreateProject.Enabled)
         f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AirportDataSavesValuesAndAddsRefusesAndDeletesRunways()
+        Reset()
+        CreateProject("Beta", "Beta Field", Sub(a)
+                                                a.Airport_ElevationTextBox.Text = "350"
+                                                a.AnalystTextBox.Text = "Ann"
+                                                a.cmdAddRWY.PerformClick()
+                                                a.RWY_IDTextBox.Text = "7"
+                                                a.cmdSaveRWY.PerformClick()
+                                                a.RWY_IDTextBox.Text = "09"
+                                                a.ASDATextBox.Text = "8000"
+                                                a.LDATextBox.Text = "7500"
+                                                a.CategoryTextBox.Text = "CAT I"
+                                                a.cmdSaveRWY.PerformClick()
+                                            End Sub)
+        Assert.Contains("Database requirement: RWY ID must have at least 2 digits.", Messages)
+        Assert.Equal(350.0, Scalar("SELECT Airport_Elevation FROM Project_Characteristics"))
+        Assert.Equal("Ann", Scalar("SELECT Analyst FROM Project_Characteristics"))
+        Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM RWY_Characteristics"))
+        Assert.Equal(8000.0, Scalar("SELECT ASDA FROM RWY_Characteristics WHERE RWY_ID = '09' AND [Project ID] = " & gnumprojectID))
+        Answer("Yes")
+        WhenShown(Of AirportData)(Sub(a) Later(a, Sub()
+                                                        a.cmdDeleteRWY.PerformClick()
+                                                        a.cmdDone.PerformClick()
+                                                    End Sub))
+        Dim frm As New AirportData
+        frm.ShowDialog()
+        Assert.Contains("Database change: Runway 09 will be permanently deleted from the project database. Continue?", Messages)
+        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM RWY_Characteristics"))
     End Sub
 
 End Class
