@@ -37,6 +37,8 @@ Public Class AirportData
             ' The new project row is written and reloaded at once, so it exists in the database
             ' before any runway is tied to it.
             Project_CharacteristicsBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row; .NET moves it to the new one.
+            Project_CharacteristicsBindingSource.Position = Project_CharacteristicsBindingSource.Count - 1
             Project_IDTextBox.Text = gnumprojectID
             ' These numbers become text here and reach the row through the bindings when Validate
             ' runs below.
@@ -120,6 +122,7 @@ Public Class AirportData
         CategoryTextBox.Enabled = True
         cmdSaveRWY.Enabled = True
         RWY_CharacteristicsBindingSource.AddNew()
+        RWY_CharacteristicsBindingSource.Position = RWY_CharacteristicsBindingSource.Count - 1
         ' Ties the new runway to the current project, since the runway list is filtered by this
         ' ID.
         Project_IDTextBox1.Text = gnumprojectID

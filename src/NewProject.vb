@@ -21,6 +21,8 @@ Err:    Me.ProjectsBindingSource.CancelEdit()
     Private Sub NewProject_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ProjectsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.Projects)
         Me.ProjectsBindingSource.AddNew()
+        ' Mono's AddNew leaves the position on the old row; .NET moves it to the new one.
+        Me.ProjectsBindingSource.Position = Me.ProjectsBindingSource.Count - 1
         cmdCreateProject.Enabled = False
     End Sub
 

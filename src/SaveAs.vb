@@ -38,6 +38,8 @@ Errhandler:
         ' This blank row becomes the new project; the bound text boxes edit it, and the Create
         ' Project button stays disabled until the name is typed.
         Me.ProjectsBindingSource.AddNew()
+        ' Mono's AddNew leaves the position on the old row; .NET moves it to the new one.
+        Me.ProjectsBindingSource.Position = Me.ProjectsBindingSource.Count - 1
         cmdCreateProject.Enabled = False
 
     End Sub

@@ -14,9 +14,14 @@ Public Class ProjectTests
         End Using
     End Function
 
-    ''' <summary>Runs the steps from the form's own message loop, so the message boxes they raise get answered.</summary>
+    ''' <summary>Runs the steps a moment later from the form's own message loop, once its dialog loop runs, so the message boxes they raise get answered.</summary>
     Private Sub Later(ByVal frm As Form, ByVal act As Action)
-        frm.BeginInvoke(act)
+        Dim tmr As New Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 tmr.Dispose()
+                                 act()
+                             End Sub
+        tmr.Start()
     End Sub
 
     ''' <summary>File > New Project through the form; Airport Characteristics, opened by it, runs the action and is closed with Done.</summary>
@@ -81,6 +86,86 @@ Public Class ProjectTests
         frm.ShowDialog()
         Assert.Contains("Database change: Runway 09 will be permanently deleted from the project database. Continue?", Messages)
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM RWY_Characteristics"))
+    End Sub
+
+    <Fact>
+    Public Sub OpenExistingProjectListsProjectsAndLoadsTheChosenOne()
+        Reset()
+        CreateProject("Alpha", "Alpha Field")
+        CreateProject("Beta", "Beta Field")
+        Dim lngBeta As Long = CLng(Scalar("SELECT [Project ID] FROM Projects WHERE [Project Name] = 'Beta'"))
+        gdbproject = "" : gnumprojectID = 0
+        Dim f As New ProjectList
+        f.Show()
+        Assert.Equal({"Alpha - Alpha Field", "Beta - Beta Field"}, f.ComboBox1.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("Combo"))).ToArray())
+        f.ComboBox1.SelectedIndex = 1
+        Assert.Equal("Beta.mdb", f.lblFileName.Text)
+        f.cmdLoadAirportFile.PerformClick()
+        Assert.Equal(Application.StartupPath & "\My RSA Projects\Beta\Beta.mdb", gdbproject)
+        Assert.Equal(lngBeta, CLng(gnumprojectID))
+        Assert.Equal("Beta Field", gstrairportname)
+        Assert.Equal("Runway Safety Area Probability Analysis - Beta Field", GARVOLIA.My.MyProject.Forms.frmMain.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsCopiesProjectDatabaseDrawingsCharacteristicsAndRunways()
+        Reset()
+        CreateProject("Alpha", "Alpha Field", Sub(a)
+                                                  a.Airport_ElevationTextBox.Text = "120"
+                                                  a.cmdAddRWY.PerformClick()
+                                                  a.RWY_IDTextBox.Text = "18"
+                                                  a.ASDATextBox.Text = "9000"
+                                                  a.cmdSaveRWY.PerformClick()
+                                              End Sub)
+        Dim lngOld As Long = CLng(gnumprojectID)
+        File.WriteAllText(Path.Combine(AppFolder, "My RSA Projects", "Alpha", "RSA Drawings", "RWY18.xlsx"), "drawing")
+        Dim f As New SaveAs
+        f.Show()
+        f.Project_NameTextBox.Text = "Gamma"
+        f.Airport_NameTextBox.Text = "Alpha Field"
+        WhenShown(Of AirportData)(Sub(a) Later(a, Sub() a.cmdDone.PerformClick()))
+        f.cmdCreateProject.PerformClick()
+        Dim strFolder As String = Path.Combine(AppFolder, "My RSA Projects", "Gamma")
+        Assert.True(File.Exists(Path.Combine(strFolder, "Gamma.mdb")))
+        Assert.Equal("drawing", File.ReadAllText(Path.Combine(strFolder, "RSA Drawings", "RWY18.xlsx")))
+        Assert.NotEqual(lngOld, CLng(gnumprojectID))
+        Assert.Equal(120.0, Scalar("SELECT Airport_Elevation FROM Project_Characteristics WHERE [Project ID] = " & gnumprojectID))
+        Assert.Equal(9000.0, Scalar("SELECT ASDA FROM RWY_Characteristics WHERE RWY_ID = '18' AND [Project ID] = " & gnumprojectID))
+        Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM RWY_Characteristics"))
+    End Sub
+
+    <Fact>
+    Public Sub ModelParametersShowTheFiveIncidentsInBothGrids()
+        Reset()
+        Dim f As New ModelParameters
+        f.Show()
+        Dim incidents = {"LDOR", "LDUS", "LDVO", "TOOR", "TOVO"}
+        For Each grd As DataGridView In {f.Frequency_Model_ParametersDataGridView, f.Location_Probability_Model_ParametersDataGridView}
+            Assert.Equal(incidents, grd.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(x) x).ToArray())
+        Next
+        f.Button1.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub CheckProjectStatusShowsTheProjectAndItsRunwayFlags()
+        Reset()
+        CreateProject("Delta", "Delta Field", Sub(a)
+                                                  a.cmdAddRWY.PerformClick()
+                                                  a.RWY_IDTextBox.Text = "27"
+                                                  a.cmdSaveRWY.PerformClick()
+                                              End Sub)
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(AppFolder, "ZENVIREL408_main.mdb"))
+            cn.Open()
+            Call New Mono.Data.Sqlite.SqliteCommand("UPDATE RWY_Characteristics SET CTRL_IncProb = 1", cn).ExecuteNonQuery()
+        End Using
+        Dim f As New CheckStatusAnalysis
+        f.Show()
+        Assert.Equal("Delta", f.Project_NameTextBox.Text)
+        Assert.Equal("Delta Field", f.Airport_NameTextBox.Text)
+        Dim row As DataGridViewRow = f.RWY_CharacteristicsDataGridView.Rows(0)
+        Assert.Equal("27", row.Cells(0).Value)
+        Assert.Equal({True, False, False}, {row.Cells(1).Value, row.Cells(2).Value, row.Cells(3).Value})
+        f.cmdDone.PerformClick()
     End Sub
 
 End Class
