@@ -485,7 +485,7 @@ Partial Class AircraftDatabase
         '
         'CommuterCheckBox
         '
-        Me.CommuterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BindingSource1, "Commuter", True))
+        Me.CommuterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "Commuter", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CommuterCheckBox.Location = New System.Drawing.Point(124, 501)
         Me.CommuterCheckBox.Name = "CommuterCheckBox"
         Me.CommuterCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -586,6 +586,8 @@ Partial Class AircraftDatabase
         '
         'DataGridView2
         '
+        ' Mono's grid fails (NullReferenceException in CancelEdit) when + adds a row while the grid shows its own new row; .NET copes. Rows are added with +.
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.AutoGenerateColumns = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control

@@ -15,6 +15,8 @@ Public Class AircraftDatabase
     ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         chkUpdate.Checked = True
+        ' Mono's AddNew leaves the position on the old row; .NET moves it to the new one (the navigator adds it after this handler).
+        BeginInvoke(New MethodInvoker(Sub() BindingSource1.Position = BindingSource1.Count - 1))
         ICAO_CodeTextBox.Enabled = True
         ManufacturerTextBox.Enabled = True
         Type_codeTextBox.Enabled = True
@@ -170,6 +172,10 @@ Public Class AircraftDatabase
     ''' commits reach the database only on a later Update.
     ''' </summary>
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
+        ' Mono's EndEdit does not write the bound boxes into the row as .NET's does, so they are written first (a box whose text does not parse, e.g. empty, is left out).
+        For Each b As Binding In BindingSource1.CurrencyManager.Bindings : Try : b.WriteValue() : Catch : End Try : Next
+        ' A lone new row is committed here: with one record the moves below cannot run.
+        BindingSource1.EndEdit()
         'verify that latest changes saved to the database
         AircraftTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
         'dirty shortcut to refresh the dataset

@@ -115,6 +115,8 @@ Partial Public Class ZENVIREL408_mainDataSet
             MyBase.Columns.Add(Me.columnApproach_Speed)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
+            ' Jet numbers an empty table's first row 1, so a new row's ID matches the one the database gives it (edits find the row).
+            Me.columnID.AutoIncrementSeed = 1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnAircraft_name.MaxLength = 255

@@ -168,4 +168,30 @@ Public Class ProjectTests
         f.cmdDone.PerformClick()
     End Sub
 
+    <Fact>
+    Public Sub AircraftDatabaseAddsEditsAndDeletesAircraftThatStayAfterReopening()
+        Reset()
+        Dim f As New AircraftDatabase
+        f.Show()
+        For Each strName As String In {"Alpha Jet", "Beta Prop"}
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Application.DoEvents()
+            f.Aircraft_nameTextBox.Text = strName
+            f.MTOWTextBox.Text = "7500"
+            f.cmdUpdate.PerformClick()
+        Next
+        f.ManufacturerTextBox.Text = "Maker"
+        f.cmdUpdate.PerformClick()
+        f.BindingNavigatorMoveFirstItem.PerformClick()
+        f.BindingNavigatorDeleteItem.PerformClick()
+        f.cmdUpdate.PerformClick()
+        f.cmdDone.PerformClick()
+        Dim g As New AircraftDatabase
+        g.Show()
+        Assert.Equal(1, g.BindingSource1.Count)
+        Assert.Equal({"Beta Prop", "Maker"}, {g.Aircraft_nameTextBox.Text, g.ManufacturerTextBox.Text})
+        Assert.Equal("Beta Prop|Maker|7500.0", Scalar("SELECT group_concat(Aircraft_name || '|' || Manufacturer || '|' || MTOW) FROM Aircraft"))
+        g.cmdDone.PerformClick()
+    End Sub
+
 End Class
