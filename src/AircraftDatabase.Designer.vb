@@ -485,6 +485,7 @@ Partial Class AircraftDatabase
         '
         'CommuterCheckBox
         '
+        ' Mono's Binding cannot turn the Yes/No Boolean (or Null) into a CheckState as .NET's does; Checked takes it, Null shown as No.
         Me.CommuterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BindingSource1, "Commuter", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CommuterCheckBox.Location = New System.Drawing.Point(124, 501)
         Me.CommuterCheckBox.Name = "CommuterCheckBox"
