@@ -194,6 +194,11 @@ Public Class AircraftDatabase
 
     End Sub
 
+    Private Sub AircraftDatabase_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono validates every bound box before closing and refuses an empty number; .NET closes a dialog without that check.
+        e.Cancel = False
+    End Sub
+
     Private Sub cmdDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDone.Click
         Me.Close()
     End Sub

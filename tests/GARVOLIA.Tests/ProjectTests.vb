@@ -186,6 +186,7 @@ Public Class ProjectTests
         f.BindingNavigatorDeleteItem.PerformClick()
         f.cmdUpdate.PerformClick()
         f.cmdDone.PerformClick()
+        Assert.True(f.IsDisposed)
         Dim g As New AircraftDatabase
         g.Show()
         Assert.Equal(1, g.BindingSource1.Count)
