@@ -368,7 +368,8 @@ Partial Class AirportData
         '
         'Airport_HubCheckBox
         '
-        Me.Airport_HubCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Project_CharacteristicsBindingSource, "Airport_Hub", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        ' Mono's Binding cannot turn the Yes/No Boolean (or Null) into a CheckState as .NET's does; Checked takes it, Null shown as No.
+        Me.Airport_HubCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Project_CharacteristicsBindingSource, "Airport_Hub", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Airport_HubCheckBox.Location = New System.Drawing.Point(573, 152)
         Me.Airport_HubCheckBox.Name = "Airport_HubCheckBox"
         Me.Airport_HubCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -376,7 +377,8 @@ Partial Class AirportData
         '
         'Airport_Commuter_OpCheckBox
         '
-        Me.Airport_Commuter_OpCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.Project_CharacteristicsBindingSource, "Airport_Commuter_Op", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        ' Mono's Binding cannot turn the Yes/No Boolean (or Null) into a CheckState as .NET's does; Checked takes it, Null shown as No.
+        Me.Airport_Commuter_OpCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Project_CharacteristicsBindingSource, "Airport_Commuter_Op", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Airport_Commuter_OpCheckBox.Location = New System.Drawing.Point(573, 126)
         Me.Airport_Commuter_OpCheckBox.Name = "Airport_Commuter_OpCheckBox"
         Me.Airport_Commuter_OpCheckBox.Size = New System.Drawing.Size(104, 24)

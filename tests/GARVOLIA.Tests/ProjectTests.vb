@@ -63,6 +63,7 @@ Public Class ProjectTests
         CreateProject("Beta", "Beta Field", Sub(a)
                                                 a.Airport_ElevationTextBox.Text = "350"
                                                 a.AnalystTextBox.Text = "Ann"
+                                                a.Airport_HubCheckBox.Checked = True
                                                 a.cmdAddRWY.PerformClick()
                                                 a.RWY_IDTextBox.Text = "7"
                                                 a.cmdSaveRWY.PerformClick()
@@ -75,10 +76,12 @@ Public Class ProjectTests
         Assert.Contains("Database requirement: RWY ID must have at least 2 digits.", Messages)
         Assert.Equal(350.0, Scalar("SELECT Airport_Elevation FROM Project_Characteristics"))
         Assert.Equal("Ann", Scalar("SELECT Analyst FROM Project_Characteristics"))
+        Assert.Equal(True, Scalar("SELECT Airport_Hub FROM Project_Characteristics"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM RWY_Characteristics"))
         Assert.Equal(8000.0, Scalar("SELECT ASDA FROM RWY_Characteristics WHERE RWY_ID = '09' AND [Project ID] = " & gnumprojectID))
         Answer("Yes")
         WhenShown(Of AirportData)(Sub(a) Later(a, Sub()
+                                                        Assert.True(a.Airport_HubCheckBox.Checked)
                                                         a.cmdDeleteRWY.PerformClick()
                                                         a.cmdDone.PerformClick()
                                                     End Sub))
