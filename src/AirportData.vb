@@ -37,8 +37,10 @@ Public Class AirportData
             ' The new project row is written and reloaded at once, so it exists in the database
             ' before any runway is tied to it.
             Project_CharacteristicsBindingSource.AddNew()
-            ' Mono's AddNew leaves the position on the old row; .NET moves it to the new one.
-            Project_CharacteristicsBindingSource.Position = Project_CharacteristicsBindingSource.Count - 1
+            ' Mono's AddNew leaves the position on the old row; .NET moves it to the new one. The
+            ' empty Project ID pushed into its box makes an invalid runway filter, which .NET's
+            ' binding swallows and Mono's throws; the ID is set just below.
+            Try : Project_CharacteristicsBindingSource.Position = Project_CharacteristicsBindingSource.Count - 1 : Catch : End Try
             Project_IDTextBox.Text = gnumprojectID
             ' These numbers become text here and reach the row through the bindings when Validate
             ' runs below.
