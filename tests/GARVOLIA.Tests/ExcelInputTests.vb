@@ -12,36 +12,6 @@ Public Class ExcelInputTests
         gdbproject = Path.Combine(strProjectPath, "KTST.mdb")
     End Sub
 
-    ' Types the path into the file dialog the code opens next and presses its Open/Save button.
-    Private Sub PickFile(ByVal dlg As FileDialog, ByVal strFile As String)
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim frm As Form = Field(GetType(CommonDialog), dlg, "form")
-                                 If frm Is Nothing OrElse Not frm.Visible Then Return
-                                 tmr.Dispose()
-                                 CType(Field(GetType(FileDialog), dlg, "fileNameComboBox"), ComboBox).Text = strFile
-                                 CType(Field(GetType(FileDialog), dlg, "openSaveButton"), Button).PerformClick()
-                             End Sub
-        tmr.Start()
-    End Sub
-
-    Private Shared Function Field(ByVal t As Type, ByVal obj As Object, ByVal strName As String) As Object
-        Return t.GetField(strName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(obj)
-    End Function
-
-    ' A workbook made from the program's input template, with the given rows under its header.
-    Private Function MakeWorkbook(ByVal strTemplate As String, ByVal strFile As String, ByVal rows As Object()()) As String
-        Dim xl As New Excel.Application
-        Dim wb As Excel.Workbook = xl.Workbooks.Open(Path.Combine(AppFolder, strTemplate))
-        For r As Integer = 0 To rows.Length - 1
-            For c As Integer = 0 To rows(r).Length - 1
-                wb.Worksheets(1).Cells(r + 2, c + 1).Value = rows(r)(c)
-            Next
-        Next
-        wb.SaveAs(Filename:=Path.Combine(strProjectPath, strFile), FileFormat:=51)
-        Return Path.Combine(strProjectPath, strFile)
-    End Function
-
     Private Function Query(ByVal strDb As String, ByVal strSQL As String) As DataTable
         Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & strDb)
             Dim dt As New DataTable
@@ -57,11 +27,11 @@ Public Class ExcelInputTests
     Public Sub HodWorkbookImportsIntoNodFinalAndABadRunwayStopsTheImport()
         Reset()
         LoadProject()
-        Dim strGood As String = MakeWorkbook("Template - HOD Input File.xltx", "hod.xlsx", {
+        Dim strGood As String = MakeWorkbook("Template - HOD Input File.xltx", Path.Combine(strProjectPath, "hod.xlsx"), {
             New Object() {"H1", #2020-01-05 10:30:00#, "07", "A", "AB12", "B738", "Commercial", "Pax"},
             New Object() {"H2", #2020-01-05 11:00:00#, "25R", "D", Nothing, "C172", "GA", "Local"},
             New Object() {"H3", #2020-01-06 09:15:00#, "07", "D", "AB13", "B738", "Commercial", "Pax"}})
-        Dim strBad As String = MakeWorkbook("Template - HOD Input File.xltx", "bad.xlsx", {
+        Dim strBad As String = MakeWorkbook("Template - HOD Input File.xltx", Path.Combine(strProjectPath, "bad.xlsx"), {
             New Object() {"B1", #2020-02-01 08:00:00#, "12", "A", "X1", "A320", "Commercial", "Pax"},
             New Object() {"B2", #2020-02-01 09:00:00#, "7R", "A", "X2", "A320", "Commercial", "Pax"}})
         Dim f As New ViewOperations
@@ -94,7 +64,7 @@ Public Class ExcelInputTests
     Public Sub WeatherWorkbookImportsIntoClimateReplacingEarlierRecords()
         Reset()
         LoadProject()
-        Dim strFile As String = MakeWorkbook("Template - Weather Input File.xltx", "wx.xlsx", {
+        Dim strFile As String = MakeWorkbook("Template - Weather Input File.xltx", Path.Combine(strProjectPath, "wx.xlsx"), {
             New Object() {#2020-01-05 10:00:00#, 10, 270, 12, 41, 2500, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 1},
             New Object() {#2020-01-05 11:00:00#, 2.5, 250, 8, 39, Nothing, 0, 1}})
         Dim f As New ViewWeather

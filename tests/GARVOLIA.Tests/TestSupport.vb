@@ -67,6 +67,35 @@ Module TestSupport
         Next
     End Sub
 
+    ''' <summary>Types the path into the file dialog the code opens next and presses its Open/Save button.</summary>
+    Public Sub PickFile(ByVal dlg As FileDialog, ByVal strFile As String)
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm As Form = Field(GetType(CommonDialog), dlg, "form")
+                                 If frm Is Nothing OrElse Not frm.Visible Then Return
+                                 tmr.Dispose()
+                                 CType(Field(GetType(FileDialog), dlg, "fileNameComboBox"), ComboBox).Text = strFile
+                                 CType(Field(GetType(FileDialog), dlg, "openSaveButton"), Button).PerformClick()
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    Private Function Field(ByVal t As Type, ByVal obj As Object, ByVal strName As String) As Object
+        Return t.GetField(strName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(obj)
+    End Function
+
+    ''' <summary>A workbook made from the program's input template with the given rows under its header, saved as strFile.</summary>
+    Public Function MakeWorkbook(ByVal strTemplate As String, ByVal strFile As String, ByVal rows As Object()()) As String
+        Dim wb = (New Microsoft.Office.Interop.Excel.Application).Workbooks.Open(Path.Combine(AppFolder, strTemplate))
+        For r As Integer = 0 To rows.Length - 1
+            For c As Integer = 0 To rows(r).Length - 1
+                wb.Worksheets(1).Cells(r + 2, c + 1).Value = rows(r)(c)
+            Next
+        Next
+        wb.SaveAs(Filename:=strFile, FileFormat:=51)
+        Return strFile
+    End Function
+
     Private Function MessageText(ByVal frm As Form) As String
         Dim fld = frm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         If fld Is Nothing Then Return ""
