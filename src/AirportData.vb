@@ -155,6 +155,9 @@ Public Class AirportData
         'Opens RSALayout window.
         Dim RSALayout As New RSALayout
         RSALayout.ShowDialog(Me)
+        ' RSALayout saves the runways through its own adapter, and Mono's save here writes every
+        ' bound box back into the row, so the rows are reloaded with what it saved.
+        Me.RWY_CharacteristicsTableAdapter.Fill(Me.ZENVIREL408_mainDataSet.RWY_Characteristics)
 
     End Sub
 

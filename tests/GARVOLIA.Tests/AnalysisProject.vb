@@ -19,30 +19,27 @@ Module AnalysisProject
         frmNew.Airport_CodeTextBox.Text = "TST"
         frmNew.cmdCreateProject.PerformClick()
 
-        ' Input Data > Airport Characteristics again for the RSA layout, left by closing the window:
-        ' its Done would write back its own copy of the runways, from before the drawings were named.
+        ' Input Data > Airport Characteristics again for the RSA layout, then Done.
         WhenShown(Of AirportData)(Sub(a) a.BeginInvoke(Sub()
                                                            a.cmdRSALayout.PerformClick()
-                                                           a.Close()
+                                                           a.cmdDone.PerformClick()
                                                        End Sub))
         WhenShown(Of RSALayout)(Sub(r) r.BeginInvoke(Sub() DrawRSAs(r, intRSACells)))
         Call New AirportData().ShowDialog()
 
-        ' The aircraft go in through the TableAdapter the Aircraft Database form uses: under Mono its
-        ' navigator's Add New stays on the row already shown, and moving to the new row fails on its empty Commuter box.
-        Dim dsMain As New ZENVIREL408_mainDataSet
-        Dim taAircraft As New ZENVIREL408_mainDataSetTableAdapters.AircraftTableAdapter
-        For Each acft As Object() In {New Object() {"Boeing 737-800", "B738", "738", "L2J", 174200, 7600, 5400, 117.5, 162},
-                                      New Object() {"Dash 8-400", "DH8D", "DH4", "L2T", 64500, 4200, 4000, 93.3, 78}}
-            Dim rowAcft As DataRow = dsMain.Aircraft.NewRow()
-            rowAcft("Aircraft_name") = acft(0) : rowAcft("ICAO_Code") = acft(1) : rowAcft("IATA_Code") = acft(2) : rowAcft("Type_code") = acft(3)
-            rowAcft("MTOW") = acft(4) : rowAcft("Take_Off_Dist") = acft(5) : rowAcft("Landing_Dist") = acft(6) : rowAcft("Wingspan") = acft(7)
-            rowAcft("Seating") = acft(8) : rowAcft("Commuter") = False : rowAcft("Manufacturer") = "Test"
-            rowAcft("Length") = 110 : rowAcft("Height") = 40 : rowAcft("Dist_Btw_Gears_Center") = 20 : rowAcft("Landing_Gear") = "T"
-            rowAcft("V2") = 150 : rowAcft("Approach_Speed") = 140
-            dsMain.Aircraft.Rows.Add(rowAcft)
+        ' Software Parameters > Aircraft Database: two aircraft added with the navigator's Add New.
+        Dim frmAircraft As New AircraftDatabase
+        frmAircraft.Show()
+        For Each acft As String() In {New String() {"Boeing 737-800", "B738", "738", "174200", "7600", "5400", "117.5", "162"},
+                                      New String() {"Dash 8-400", "DH8D", "DH4", "64500", "4200", "4000", "93.3", "78"}}
+            frmAircraft.BindingNavigatorAddNewItem.PerformClick()
+            Application.DoEvents()
+            frmAircraft.Aircraft_nameTextBox.Text = acft(0) : frmAircraft.ICAO_CodeTextBox.Text = acft(1) : frmAircraft.IATA_CodeTextBox.Text = acft(2)
+            frmAircraft.MTOWTextBox.Text = acft(3) : frmAircraft.Take_Off_DistTextBox.Text = acft(4) : frmAircraft.Landing_DistTextBox.Text = acft(5)
+            frmAircraft.WingspanTextBox.Text = acft(6) : frmAircraft.SeatingTextBox.Text = acft(7)
+            frmAircraft.cmdUpdate.PerformClick()
         Next
-        taAircraft.Update(dsMain)
+        frmAircraft.cmdDone.PerformClick()
 
         ' Operations in NOD order: the first two on 09 and the ZZZZ arrival last.
         Dim strHOD As String = MakeWorkbook("Template - HOD Input File.xltx", Path.Combine(AppFolder, "My RSA Projects", ProjectName, "hod.xlsx"), {
@@ -75,11 +72,6 @@ Module AnalysisProject
         a.Apt_Annual_VolumeTextBox.Text = "1000"
         For Each strRWY As String In {"09", "27"}
             a.cmdAddRWY.PerformClick()
-            ' Mono's AddNew leaves the position on the runway already there (t3 is mending cmdAddRWY); until then it is moved here.
-            If a.RWY_CharacteristicsBindingSource.Position < a.RWY_CharacteristicsBindingSource.Count - 1 Then
-                a.RWY_CharacteristicsBindingSource.Position = a.RWY_CharacteristicsBindingSource.Count - 1
-                a.Project_IDTextBox1.Text = gnumprojectID
-            End If
             a.RWY_IDTextBox.Text = strRWY
             a.ASDATextBox.Text = "8000"
             a.LDATextBox.Text = "7500"

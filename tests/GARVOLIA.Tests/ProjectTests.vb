@@ -1,10 +1,5 @@
 Public Class ProjectTests
 
-    ''' <summary>The table adapters open |DataDirectory|, which is the program's own folder when it runs; here it is set to the same.</summary>
-    Public Sub New()
-        AppDomain.CurrentDomain.SetData("DataDirectory", AppFolder)
-    End Sub
-
     Private Function Scalar(ByVal strSQL As String) As Object
         Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(AppFolder, "ZENVIREL408_main.mdb"))
             cn.Open()
