@@ -1,10 +1,6 @@
 ''' <summary>The Jet rules the program's SQL and adapters rest on, on the main database beside the program.</summary>
 Public Class JetTests
 
-    Public Sub New()
-        AppDomain.CurrentDomain.SetData("DataDirectory", AppFolder)
-    End Sub
-
     <Fact>
     Public Sub AdoTakesJetSqlAndUpdatesTheCurrentRowInPlace()
         Reset()
