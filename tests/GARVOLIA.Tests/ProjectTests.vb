@@ -86,6 +86,35 @@ Public Class ProjectTests
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM RWY_Characteristics"))
     End Sub
 
+    ''' <summary>Moves focus to the box and types the text over its own, one character at a time, as a user does.</summary>
+    Private Sub TypeInto(ByVal box As TextBox, ByVal strText As String)
+        box.Focus()
+        box.SelectAll()
+        For Each ch As Char In strText
+            box.SelectedText = ch
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AirportDataStoresWhatIsTypedOnASecondProject()
+        Reset()
+        CreateProject("Alpha", "Alpha Field")
+        CreateProject("Beta", "Beta Field", Sub(a)
+                                                TypeInto(a.Airport_ElevationTextBox, "5525")
+                                                TypeInto(a.Apt_Annual_VolumeTextBox, "12000")
+                                                a.Airport_HubCheckBox.Focus()
+                                                a.Airport_HubCheckBox.Checked = True
+                                                a.cmdAddRWY.PerformClick()
+                                                TypeInto(a.RWY_IDTextBox, "09")
+                                                TypeInto(a.ASDATextBox, "8000")
+                                                a.cmdSaveRWY.PerformClick()
+                                                TypeInto(a.Airport_ElevationTextBox, "7000")
+                                                TypeInto(a.AnalystTextBox, "Ann")
+                                            End Sub)
+        Assert.Equal("7000.0|12000|1|Ann", Scalar("SELECT Airport_Elevation || '|' || Apt_Annual_Volume || '|' || Airport_Hub || '|' || Analyst FROM Project_Characteristics WHERE [Project ID] = " & gnumprojectID))
+        Assert.Equal(8000.0, Scalar("SELECT ASDA FROM RWY_Characteristics WHERE RWY_ID = '09' AND [Project ID] = " & gnumprojectID))
+    End Sub
+
     <Fact>
     Public Sub OpenExistingProjectListsProjectsAndLoadsTheChosenOne()
         Reset()
