@@ -33,10 +33,9 @@ Err:    Me.ProjectsBindingSource.CancelEdit()
         Dim strDestination As String
         strDbDirectory = Application.StartupPath & "\" & "Template - RSA Project Database.mdb"
 
-        gstrprojectfolder = Project_NameTextBox.Text
         ' A VB string compared with Nothing is also equal to an empty string, so an empty name is
         ' caught here.
-        If gstrprojectfolder = Nothing Then
+        If Project_NameTextBox.Text = Nothing Then
 
             MessageBox.Show("Please enter a project name.", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
@@ -46,6 +45,9 @@ Err:    Me.ProjectsBindingSource.CancelEdit()
             ' Saving runs through the save button's handler, so its error branch also applies when
             ' the project is created here.
             Me.ProjectsBindingNavigatorSaveItem.PerformClick()
+            ' A refused name leaves the row unsaved: the form stays open with the suggested name.
+            If Me.ZENVIREL408_mainDataSet.HasChanges() Then Exit Sub
+            gstrprojectfolder = Project_NameTextBox.Text
 
             If Directory.Exists(Application.StartupPath & "\" & "My RSA Projects\" & gstrprojectfolder) = False Then
 
@@ -60,7 +62,8 @@ Err:    Me.ProjectsBindingSource.CancelEdit()
             strDestination = Application.StartupPath & "\" & "My RSA Projects\" & gstrprojectfolder & "\" & File_NameTextBox.Text
             gdbproject = Application.StartupPath & "\" & "My RSA Projects\" & gstrprojectfolder & "\" & File_NameTextBox.Text
 
-            ' An existing database file with the same name is overwritten.
+            ' The name is not in use (the save refuses it), so no other project's database is
+            ' overwritten.
             File.Copy(strDbDirectory, strDestination, True)
 
             ' The refill reloads the saved row, and moving to the last row lets the project ID be

@@ -14,7 +14,7 @@ Public Class SaveAs
 Errhandler:
         Me.ProjectsBindingSource.CancelEdit()
         MessageBox.Show("Project name must be different than existing projects. Sugested name: " & Project_NameTextBox.Text & "1", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        ' The suggested name adds "1", but it is not checked against existing names again.
+        ' The suggested name adds "1"; the database checks it again when the project is created.
         Project_NameTextBox.Text = Project_NameTextBox.Text & "1"
         File_NameTextBox.Text = " "
 
@@ -58,18 +58,19 @@ Errhandler:
         Dim intNum As Integer
 
         strOldFilename = gdbproject
-        gstrprojectfolder = Project_NameTextBox.Text
 
         ' In VB an empty string equals Nothing, so an empty name also stops here.
-        If gstrprojectfolder = Nothing Then
+        If Project_NameTextBox.Text = Nothing Then
             MessageBox.Show("Please enter a project name.", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         Else
             Date_FileTextBox.Text = Date.Today
             File_NameTextBox.Text = Project_NameTextBox.Text & ".mdb"
-            ' The save handler catches its own errors, so control comes back here whether or not
-            ' the row was stored.
+            ' The save handler catches its own errors; a row left unsaved means the name was
+            ' refused, and the form stays open with the suggested name.
             ProjectsBindingNavigatorSaveItem.PerformClick()
+            If Me.ZENVIREL408_mainDataSet.HasChanges() Then Exit Sub
+            gstrprojectfolder = Project_NameTextBox.Text
             'Process folder structure
             If Not IO.Directory.Exists(Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder) Then
                 IO.Directory.CreateDirectory(Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder)
@@ -83,7 +84,8 @@ Errhandler:
             ' From here on gdbproject points at the copied database, so forms opened later work on
             ' the new project.
             gdbproject = Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder & "\" & File_NameTextBox.Text
-            ' Overwrite is True, so a file of the same name in the new folder is replaced.
+            ' The name is not in use (the save refuses it), so no other project's database is
+            ' overwritten.
             IO.File.Copy(strOldFilename, strFileName, True)
 
             ' ************************ This part starts copy drawings from old folder to new folder
@@ -141,6 +143,8 @@ Errhandler:
             rsnew.Fields("Airport_SignificantTerrain").Value = rsold.Fields("Airport_SignificantTerrain").Value
             rsnew.Fields("Growth").Value = rsold.Fields("Growth").Value
             rsnew.Fields("TLS").Value = rsold.Fields("TLS").Value
+            rsnew.Fields("Apt_Annual_Volume").Value = rsold.Fields("Apt_Annual_Volume").Value
+            rsnew.Fields("Analyst").Value = rsold.Fields("Analyst").Value
             rsnew.Update()
             rsnew.Close()
             rsold.Close()

@@ -53,6 +53,28 @@ Public Class ProjectTests
     End Sub
 
     <Fact>
+    Public Sub NewProjectRefusesANameInUseAndCreatesTheSuggestedOne()
+        Reset()
+        CreateProject("Riverton", "Riverton Field")
+        Dim lngFirst As Long = CLng(gnumprojectID)
+        Dim f As New NewProject
+        f.Show()
+        f.Project_NameTextBox.Text = "RIVERTON"
+        f.Airport_NameTextBox.Text = "Other Field"
+        WhenShown(Of AirportData)(Sub(a) Later(a, Sub() a.cmdDone.PerformClick()))
+        f.cmdCreateProject.PerformClick()
+        Assert.Contains("Database requirement: Project name must be different than existing projects. Sugested name: RIVERTON1", Messages)
+        Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM Projects"))
+        Assert.Equal({"Riverton"}, Directory.GetFileSystemEntries(Path.Combine(AppFolder, "My RSA Projects")).Select(Function(d) Path.GetFileName(d)).ToArray())
+        Assert.Equal({lngFirst.ToString(), "Riverton"}, {gnumprojectID.ToString(), gstrprojectfolder})
+        Assert.True(f.Visible)
+        Assert.Equal("RIVERTON1", f.Project_NameTextBox.Text)
+        f.cmdCreateProject.PerformClick()
+        Assert.Equal("RIVERTON1.mdb", Scalar("SELECT [File Name] FROM Projects WHERE [Project ID] = " & gnumprojectID))
+        Assert.True(File.Exists(Path.Combine(AppFolder, "My RSA Projects", "RIVERTON1", "RIVERTON1.mdb")))
+    End Sub
+
+    <Fact>
     Public Sub AirportDataSavesValuesAndAddsRefusesAndDeletesRunways()
         Reset()
         CreateProject("Beta", "Beta Field", Sub(a)
@@ -139,6 +161,8 @@ Public Class ProjectTests
         Reset()
         CreateProject("Alpha", "Alpha Field", Sub(a)
                                                   a.Airport_ElevationTextBox.Text = "120"
+                                                  a.Apt_Annual_VolumeTextBox.Text = "40000"
+                                                  a.AnalystTextBox.Text = "Ann"
                                                   a.cmdAddRWY.PerformClick()
                                                   a.RWY_IDTextBox.Text = "18"
                                                   a.ASDATextBox.Text = "9000"
@@ -156,7 +180,7 @@ Public Class ProjectTests
         Assert.True(File.Exists(Path.Combine(strFolder, "Gamma.mdb")))
         Assert.Equal("drawing", File.ReadAllText(Path.Combine(strFolder, "RSA Drawings", "RWY18.xlsx")))
         Assert.NotEqual(lngOld, CLng(gnumprojectID))
-        Assert.Equal(120.0, Scalar("SELECT Airport_Elevation FROM Project_Characteristics WHERE [Project ID] = " & gnumprojectID))
+        Assert.Equal("120.0|40000|Ann", Scalar("SELECT Airport_Elevation || '|' || Apt_Annual_Volume || '|' || Analyst FROM Project_Characteristics WHERE [Project ID] = " & gnumprojectID))
         Assert.Equal(9000.0, Scalar("SELECT ASDA FROM RWY_Characteristics WHERE RWY_ID = '18' AND [Project ID] = " & gnumprojectID))
         Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM RWY_Characteristics"))
     End Sub
