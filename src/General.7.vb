@@ -101,7 +101,8 @@ Partial Module General
 
         Do Until adorsRSA.EOF
             ' The global is overwritten with each RSA's own RWY_ID, so after the loop it holds
-            ' the last RSA processed, not the original selection.
+            ' the last RSA processed, not the original selection; Run Analysis takes the runway
+            ' shown in its list again before a run on one runway.
             gstrRSACalcTotProb = adorsRSA.Fields("RWY_ID").Value
 
             ' A missing overrun or undershoot drawing name stops the whole run, including RSAs

@@ -158,7 +158,8 @@ Partial Module General
             LcPB1.ProgressBar1.Left = 115
 
             ' gstrRSACalcTotProb is rewritten with each runway ID, so after the loop it holds the
-            ' last runway processed.
+            ' last runway processed; Run Analysis takes the runway shown in its list again before a
+            ' run on one runway.
             Do Until recRWYProb.EOF
 
                 'UPGRADE_WARNING: Couldn't resolve default property of object recRWYProb(RWY_ID). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'

@@ -1,10 +1,12 @@
 Public Class RunAnalysis
 
+    ' The runways' rows, kept so that each run reads the flags as the database holds them.
+    Private dsRWYInfo As DataSet
+    Private adoRWYInfo As OleDb.OleDbDataAdapter
+
     Private Sub RunAnalysis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim dsRWYInfo As DataSet
         Dim cmdRWYInfo As OleDb.OleDbCommand
-        Dim adoRWYInfo As OleDb.OleDbDataAdapter
         Dim cnnRWYInfo As OleDb.OleDbConnection
         Dim strQuery As String
         Dim strConnection As String
@@ -32,6 +34,8 @@ Public Class RunAnalysis
         adoRWYInfo = New OleDb.OleDbDataAdapter(cmdRWYInfo)
         dsRWYInfo = New DataSet
         adoRWYInfo.Fill(dsRWYInfo, "RWY_Characteristics")
+        ' Keyed, so a later Fill updates the rows in place and the lists keep the runway shown.
+        dsRWYInfo.Tables("RWY_Characteristics").PrimaryKey = New DataColumn() {dsRWYInfo.Tables("RWY_Characteristics").Columns("Index")}
 
         ' Both combo boxes bind to the same DefaultView, so they share one binding position.
         ' Choosing a runway in one also selects it in the other.
@@ -74,6 +78,9 @@ Public Class RunAnalysis
         Dim adoRS As ADODB.Recordset
         Dim SQL As String
 
+
+        ' A run in this window may have set the flags since the form loaded.
+        adoRWYInfo.Fill(dsRWYInfo, "RWY_Characteristics")
 
         'Check if "Rerun Missing Data" is checked
         If chkRerun.Checked = False Then
@@ -187,8 +194,12 @@ Public Class RunAnalysis
         Dim adoRS As ADODB.Recordset
         Dim SQL As String
 
+        adoRWYInfo.Fill(dsRWYInfo, "RWY_Characteristics")
         'Check to see if any results need to be deleted before running a new analysis
         If gbolAllRSATotProb = False Then
+            ' An all-runways run leaves gstrRSACalcTotProb at its last runway, and the list raises no
+            ' SelectedValueChanged while its value stays, so the runway shown is taken here.
+            gstrRSACalcTotProb = ComboBox2.SelectedItem("RWY_ID")
             If ComboBox2.SelectedItem("CTRL_TotProb") = True Then 'if results already exist for this runway
                 result = MessageBox.Show("Runway " & ComboBox2.SelectedItem("RWY_ID") & " has already been analyzed. Overwrite existing results?", "Project Analysis", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If result = Windows.Forms.DialogResult.No Then
@@ -232,8 +243,10 @@ Public Class RunAnalysis
         Dim SQL As String
 
 
+        adoRWYInfo.Fill(dsRWYInfo, "RWY_Characteristics")
         'Check to see if any results need to be deleted before running a new analysis
         If gbolAllRSATotProb = False Then
+            gstrRSACalcTotProb = ComboBox2.SelectedItem("RWY_ID")
             If ComboBox2.SelectedItem("CTRL_TotProbRisk") = True Then 'if results already exist for this runway
                 result = MessageBox.Show("Runway " & ComboBox2.SelectedItem("RWY_ID") & " has already been analyzed. Overwrite existing results?", "Project Analysis", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 

@@ -82,6 +82,33 @@ Public Class AnalysisTests
     End Sub
 
     <Fact>
+    Public Sub ARunOnOneRunwayAfterAnAllRunwaysRunInTheSameWindowOverwritesTheRunwayShown()
+        Reset()
+        MakeAnalysisProject()
+        Dim frm As New RunAnalysis
+        frm.Show()
+        Dim fnCount = Function(strSQL As String) Query(gdbproject, strSQL).Rows.Count
+        Dim intNOD As Integer = RunFrequency(frm).Rows.Count
+        frm.cmdTotProb.PerformClick()
+        Dim intRSA As Integer = fnCount("SELECT * FROM RSA_Probabilities")
+        frm.RadioButton2.Checked = True
+        frm.RadioButton3.Checked = True
+        frm.ComboBox1.SelectedIndex = 0
+        Answer("Yes")
+        frm.cmdIncProb.PerformClick()
+        Assert.Contains("Project Analysis: Runway 09 has already been analyzed. Overwrite existing results?", Messages)
+        Assert.Equal(intNOD, fnCount("SELECT * FROM NOD_Probabilities"))
+        Messages.Clear()
+        Answer("Yes")
+        frm.cmdTotProb.PerformClick()
+        frm.Close()
+        Assert.Equal({"Project Analysis: Runway 09 has already been analyzed. Overwrite existing results?"}, Messages.ToArray())
+        Assert.Equal(intRSA, fnCount("SELECT * FROM RSA_Probabilities"))
+        ' The all-runways run wrote 27 last; the rows written last are now those of 09, the runway shown.
+        Assert.Equal("09", Query(gdbproject, "SELECT RSA FROM RSA_Probabilities ORDER BY rowid DESC LIMIT 1").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub RiskStepForAllRunwaysWritesRowsForBothEnds()
         Reset()
         MakeAnalysisProject()
