@@ -58,10 +58,10 @@ Public Class AirportData
 
         Project_CharacteristicsBindingSource.Filter = "[Project ID] = " & Convert.ToString(gnumprojectID)
         RWY_CharacteristicsBindingSource.Filter = "[Project ID] = " & Convert.ToString(gnumprojectID)
-        ' .NET's binding begins an edit of the row before it writes a box's value into it, so the row stays
-        ' unchanged until EndEdit and the Update on each keystroke below sends nothing. Mono's
-        ' binding writes at once, and that Update then sent the row and pushed it back into the
-        ' boxes over what was being typed.
+        ' .NET's binding begins an edit of the row before it writes a box's value into it, so the
+        ' row stays unchanged until EndEdit and the Update on each keystroke below sends nothing.
+        ' Mono's binding writes at once, and that Update then sent the row and pushed it back into
+        ' the boxes over what was being typed.
         For Each b As Binding In Project_CharacteristicsBindingSource.CurrencyManager.Bindings
             AddHandler b.Parse, Sub() Project_CharacteristicsBindingSource.Current.BeginEdit()
         Next
