@@ -168,8 +168,8 @@ Public Class AircraftDatabase
 
     ''' <summary>
     ''' Saves pending rows, then moves the current position away and back so the bound row's edits
-    ''' are ended and the fields redisplay. The Update runs before the move, so values the move
-    ''' commits reach the database only on a later Update.
+    ''' are ended and the fields redisplay. The current row's edit is ended before the Update, so
+    ''' the latest values reach the database.
     ''' </summary>
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         ' Mono's EndEdit does not write the bound boxes into the row as .NET's does, so they are written first (a box whose text does not parse, e.g. empty, is left out).
