@@ -38,9 +38,9 @@ Public Class AirportData
             ' before any runway is tied to it.
             Project_CharacteristicsBindingSource.AddNew()
             ' Mono's AddNew leaves the position on the old row; .NET moves it to the new one. The
-            ' empty Project ID pushed into its box makes an invalid runway filter, which .NET's
-            ' binding swallows and Mono's throws; the ID is set just below.
-            Try : Project_CharacteristicsBindingSource.Position = Project_CharacteristicsBindingSource.Count - 1 : Catch : End Try
+            ' empty Project ID pushed into its box leaves the runway filter as it is; the ID is set
+            ' just below.
+            Project_CharacteristicsBindingSource.Position = Project_CharacteristicsBindingSource.Count - 1
             Project_IDTextBox.Text = gnumprojectID
             ' These numbers become text here and reach the row through the bindings when Validate
             ' runs below.
@@ -73,8 +73,11 @@ Public Class AirportData
     End Sub
 
     Private Sub Project_IDTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Project_IDTextBox.TextChanged
-        ' Keeps the runway list limited to the project shown in this box.
-        RWY_CharacteristicsBindingSource.Filter = "[Project ID] = " & Project_IDTextBox.Text
+        ' Keeps the runway list limited to the project shown in this box. The box is empty only
+        ' while a new project's row is added.
+        If Project_IDTextBox.Text <> "" Then
+            RWY_CharacteristicsBindingSource.Filter = "[Project ID] = " & Project_IDTextBox.Text
+        End If
         Me.Project_CharacteristicsTableAdapter.Update(Me.ZENVIREL408_mainDataSet)
     End Sub
 
@@ -144,7 +147,7 @@ Public Class AirportData
 
     Private Sub cmdDeleteRWY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteRWY.Click
         Dim DialogResult As DialogResult = MessageBox.Show("Runway " & RWY_IDTextBox.Text & " will be permanently deleted from the project database. Continue?", "Database change", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
-        If DialogResult = DialogResult.Yes Then
+        If DialogResult = DialogResult.Yes AndAlso RWY_CharacteristicsBindingSource.Count > 0 Then
             ' RemoveCurrent only marks the row deleted in the dataset; the Update below sends the
             ' delete to the database.
             RWY_CharacteristicsBindingSource.RemoveCurrent()

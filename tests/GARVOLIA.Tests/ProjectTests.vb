@@ -96,9 +96,11 @@ Public Class ProjectTests
         Assert.Equal(True, Scalar("SELECT Airport_Hub FROM Project_Characteristics"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM RWY_Characteristics"))
         Assert.Equal(8000.0, Scalar("SELECT ASDA FROM RWY_Characteristics WHERE RWY_ID = '09' AND [Project ID] = " & gnumprojectID))
-        Answer("Yes")
+        Answer("Yes") : Answer("Yes")
         WhenShown(Of AirportData)(Sub(a) Later(a, Sub()
                                                         Assert.True(a.Airport_HubCheckBox.Checked)
+                                                        a.cmdDeleteRWY.PerformClick()
+                                                        ' With no runway left, a second delete removes nothing.
                                                         a.cmdDeleteRWY.PerformClick()
                                                         a.cmdDone.PerformClick()
                                                     End Sub))
