@@ -58,7 +58,7 @@ Partial Module General
         If rs.EOF = True Then
             MessageBox.Show("Project has not been defined.", "Please load project first.", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             rs.Close()
-
+            ObjExcel.Quit()
             GoTo jump3
 
         Else
@@ -74,6 +74,7 @@ Partial Module General
                     MessageBox.Show("Individual output for RWY " & rs.Fields("RWY_ID").Value & " has not been created. Please create individual RWY output first, prior to airport summary output.", "Individual RWY output required.", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     rs.Close()
                     rs2.Close()
+                    ObjExcel.Quit()
                     GoTo jump3
                 End If
                 rs.MoveNext()
@@ -506,7 +507,7 @@ Partial Module General
             frmMain.SaveFileDialog1.FileName = ""
             frmMain.SaveFileDialog1.ShowDialog()
             If frmMain.SaveFileDialog1.FileName <> "" Then
-                ' Save errors, such as a target file already open, are ignored and the workbook is
+                ' A save error, such as a target file already open, is told and the workbook is
                 ' still shown.
                 On Error Resume Next
                 ' Only a name ending in "xls" gets the Excel 97-2003 format. ".xlsx" and any other
@@ -518,9 +519,11 @@ Partial Module General
 
                 End If
                 ObjExcel.Visible = False
+                If Err.Number <> 0 Then MessageBox.Show("The airport output could not be saved." & vbCrLf & Err.Description, "Save failed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 On Error GoTo 0
             Else
                 ObjExcel.ActiveWorkbook.Close(False)
+                ObjExcel.Quit()
                 GoTo jump2
             End If
 
@@ -529,6 +532,7 @@ Partial Module General
             ObjBook2 = ObjExcel.ActiveWorkbook
             ObjBook2.SaveAs(Filename:=Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder & "\" & strsavefile, FileFormat:=Microsoft.Office.Interop.Excel.XlFileFormat.xlOpenXMLWorkbook)
             ObjExcel.Visible = False
+            If Err.Number <> 0 Then MessageBox.Show("The airport output could not be saved." & vbCrLf & Err.Description, "Save failed", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             On Error GoTo 0
         End If
 
@@ -545,6 +549,7 @@ jump1:
         rs3.Close()
         MessageBox.Show("No data found in RSA_Probabilities.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         ObjBook.Close(False)
+        ObjExcel.Quit()
 jump2:
         frm.ProgressBar1.Value = 0
         frm.Visible = False
