@@ -31,6 +31,11 @@ Namespace ADODB
         adVarWChar = 202
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
     <System.Runtime.InteropServices.ProgId("ADODB.Connection")>
     Public Class Connection
         Public Property Provider As String = ""
@@ -49,6 +54,12 @@ Namespace ADODB
                 Database = JetSql.OpenDatabase(Me.ConnectionString)
             End If
         End Sub
+
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(Database Is Nothing AndAlso ExcelFile Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
 
         Public Sub Close()
             If Database IsNot Nothing Then Database.Dispose()

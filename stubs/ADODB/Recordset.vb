@@ -239,7 +239,14 @@ Namespace ADODB
             m_adding = False
         End Sub
 
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(m_conn Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
+
         Public Sub Close()
+            m_conn = Nothing
             m_table = Nothing
             Names.Clear()
             m_types.Clear()
