@@ -739,20 +739,26 @@ Partial Module General
                                     ' The runway row is selected by project and by the operation's
                                     ' full RUNWAY_ID.
                                     RWY_Characteristics.Open(sql, cnxnMain, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-                                    RWY_Characteristics.MoveFirst()
-                                    ' Arrivals are compared against LDA, and all other operations
-                                    ' against ASDA.
-                                    If NOD_Final.Fields("BOUND").Value = "A" Then
-                                        ACT_DISTANCE_STOP = RWY_Characteristics.Fields("LDA").Value
+                                    If RWY_Characteristics.EOF Then
+                                        ' Without a runway row the fixed factors are used.
+                                        RWY_Characteristics.Close()
+                                        If NOD_Final.Fields("BOUND").Value = "A" Then ACT_DIST_FACTOR = 0.54 Else ACT_DIST_FACTOR = 0.65
                                     Else
-                                        ACT_DISTANCE_STOP = RWY_Characteristics.Fields("ASDA").Value
+                                        RWY_Characteristics.MoveFirst()
+                                        ' Arrivals are compared against LDA, and all other operations
+                                        ' against ASDA.
+                                        If NOD_Final.Fields("BOUND").Value = "A" Then
+                                            ACT_DISTANCE_STOP = RWY_Characteristics.Fields("LDA").Value
+                                        Else
+                                            ACT_DISTANCE_STOP = RWY_Characteristics.Fields("ASDA").Value
+                                        End If
+                                        RWY_Characteristics.Close()
+                                        ' This is required distance over available distance. 1797
+                                        ' against an LDA of 2400 gives about 0.749, and its Log10 of
+                                        ' about -0.126 enters the model. A value above 1 means more
+                                        ' distance is needed than the runway offers.
+                                        ACT_DIST_FACTOR = ACT_DISTANCE / ACT_DISTANCE_STOP
                                     End If
-                                    RWY_Characteristics.Close()
-                                    ' This is required distance over available distance. 1797
-                                    ' against an LDA of 2400 gives about 0.749, and its Log10 of
-                                    ' about -0.126 enters the model. A value above 1 means more
-                                    ' distance is needed than the runway offers.
-                                    ACT_DIST_FACTOR = ACT_DISTANCE / ACT_DISTANCE_STOP
                                 Else
                                     ' These fixed factors are used when no positive aircraft
                                     ' distance is known.
@@ -1039,6 +1045,8 @@ Climateerror:
 ' This is reached by the error trap during classification or by an empty distance field. Execution
 ' then falls through to nextNOD_FinalRec.
 Aircrafterror:
+                                On Error GoTo -1
+                                On Error GoTo 0
                                 NOD_Final.Fields("CTRL_Aircraft").Value = True
                                 NOD_Final.Fields("Comment").Value = "Missing partial aircraft data."
                                 gnumbMissingNOD = gnumbMissingNOD + 1
@@ -1062,6 +1070,7 @@ nextNOD_FinalRec:
                 Loop
                 myProgressBar.ProgressBar1.Value = 0
                 myProgressBar.Visible = False
+                myProgressBar.Dispose()
 
 
                 NOD_Probabilities.Close()
