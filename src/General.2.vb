@@ -59,7 +59,6 @@ Partial Module General
             rst_RWY_Characteristics.Open(NewSqlCommand(con, rstSQL, gstrRSACalcTotProb))
         End If
 
-        rst_RWY_Characteristics.MoveFirst()
         If rst_RWY_Characteristics.EOF Then
             MessageBox.Show("Selected RSA has not been defined.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             rst_RWY_Characteristics.Close()
@@ -67,6 +66,7 @@ Partial Module General
             ' CTRL_TotProb set.
             GoTo NoCalculation
         End If
+        rst_RWY_Characteristics.MoveFirst()
         Dim W As New ProgressBar
         Do While rst_RWY_Characteristics.EOF = False
 
@@ -370,9 +370,9 @@ Partial Module General
                                         ' pass.
                                         If RSACalc_num <> 3 Then
                                             ' The ICAO code is tried first, then IATA. If neither
-                                            ' matches, Exit Do ends the loop, so neither this
-                                            ' record nor any later record of the operation gets a
-                                            ' row.
+                                            ' matches, this record is skipped and gets no row;
+                                            ' later records of the operation are still
+                                            ' processed.
                                             rstSQL = "SELECT [MTOW] FROM [Aircraft] WHERE [ICAO_Code] = ?"
                                             rstAircraft.Open(NewSqlCommand(con, rstSQL, rst_NOD_probaux.Fields("AIRCRAFT_TYPE").Value))
                                             If rstAircraft.EOF Then
@@ -381,7 +381,8 @@ Partial Module General
                                                 rstAircraft.Open(NewSqlCommand(con, rstSQL, rst_NOD_probaux.Fields("AIRCRAFT_TYPE").Value))
                                                 If rstAircraft.EOF Then
                                                     rstAircraft.Close()
-                                                    Exit Do
+                                                    rst_NOD_probaux.MoveNext()
+                                                    Continue Do
                                                 End If
                                             End If
                                             ' sum1 = 0 means no "e" length at all. Setting pys = 1
@@ -436,7 +437,8 @@ Partial Module General
                                                 rstAircraft.Open(NewSqlCommand(con, rstSQL, rst_NOD_probaux.Fields("AIRCRAFT_TYPE").Value))
                                                 If rstAircraft.EOF Then
                                                     rstAircraft.Close()
-                                                    Exit Do
+                                                    rst_NOD_probaux.MoveNext()
+                                                    Continue Do
                                                 End If
                                             End If
                                             If sum1 = 0 Then
@@ -484,7 +486,8 @@ Partial Module General
                                                 rstAircraft.Open(NewSqlCommand(con, rstSQL, rst_NOD_probaux.Fields("AIRCRAFT_TYPE").Value))
                                                 If rstAircraft.EOF Then
                                                     rstAircraft.Close()
-                                                    Exit Do
+                                                    rst_NOD_probaux.MoveNext()
+                                                    Continue Do
                                                 End If
                                             End If
                                             If sum1 = 0 Then
@@ -531,14 +534,14 @@ Partial Module General
         Loop
 
         rstac = CreateObject("ADODB.Recordset")
-        ' The flag selection comes from gbolAllRWYIncProb and gstrRWYCalcIncProb.
-        If (gbolAllRWYIncProb) Then
+        ' The flag selection comes from gbolAllRSATotProb and gstrRSACalcTotProb.
+        If (gbolAllRSATotProb) Then
             rstSQL = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID
             ' A dynamic cursor with optimistic lock (2, 3) lets the flag be updated in place.
             rstac.Open(rstSQL, con, 2, 3)
         Else
             rstSQL = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID & " AND [RWY_ID] = ?"
-            rstac.Open(NewSqlCommand(con, rstSQL, gstrRWYCalcIncProb), , 2, 3)
+            rstac.Open(NewSqlCommand(con, rstSQL, gstrRSACalcTotProb), , 2, 3)
         End If
 
         rstac.MoveFirst()
@@ -553,6 +556,7 @@ Partial Module General
         rstac.Close()
 
 NoCalculation:
+        app.Quit()
         conproject.Close()
         con.Close()
     End Sub
