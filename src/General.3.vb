@@ -95,6 +95,7 @@ Partial Module General
         ' leaving.
         If rst2.EOF = True Then
             MessageBox.Show("Selected RSA has not been defined.", "RSA data is required.", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            objExcel.Quit()
             rst2.Close()
             conn2.Close()
             conn.Close()
@@ -274,6 +275,7 @@ NextRunway:
             p.ProgressBar1.Value = 0
             p.Visible = False
         Loop
+        p.Dispose()
 
         'Reopens the saved workbooks
         Do Until rst2.EOF = True
@@ -562,6 +564,8 @@ NextRunway:
         If rst.EOF Then
             ' No NOD_Final records for the runway means there is nothing to delete.
             MessageBox.Show("NOD table has no tower records.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            rst.Close()
+            mconn.Close()
             Exit Sub
 
         Else
