@@ -103,7 +103,7 @@ Partial Module General
 
             .Open(strSQL, db)
 
-            .MoveFirst()
+            If Not .EOF Then .MoveFirst()
             ' No matching row means there is nothing to compute, and no runway is marked as
             ' calculated.
             If .EOF Then
@@ -123,9 +123,10 @@ Partial Module General
                     ' current runway, and after the loop it holds the last one. A missing file
                     ' name ends the whole run, but rows already appended for earlier runways stay
                     ' in the table.
-                    If rs2.Fields("RSA_file_overrun").Value = Nothing Then
+                    If IsDBNull(rs2.Fields("RSA_file_overrun").Value) OrElse rs2.Fields("RSA_file_overrun").Value = Nothing Then
                         MessageBox.Show("Geometric drawing of RSA " & gstrRSACalcTotProb & " for overruns was not found. Please verify if a drawing excel file has been created for it.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         rs2.Close()
+                        App.Quit()
                         ProgressBar1.Visible = False
                         dbproject.Close()
                         db.Close()
@@ -137,9 +138,10 @@ Partial Module General
                         Runway(2) = Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder & "\RSA Drawings\" & rs2.Fields("RSA_file_overrun").Value
                     End If
 
-                    If rs2.Fields("RSA_file_undershoot").Value = Nothing Then
+                    If IsDBNull(rs2.Fields("RSA_file_undershoot").Value) OrElse rs2.Fields("RSA_file_undershoot").Value = Nothing Then
                         MessageBox.Show("Geometric drawing of RSA " & gstrRSACalcTotProb & " for undershoots was not found. Please verify if a drawing excel file has been created for it.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         rs2.Close()
+                        App.Quit()
                         ProgressBar1.Visible = False
                         dbproject.Close()
                         db.Close()
@@ -215,6 +217,7 @@ Partial Module General
                         ' length. For example, E5 = 10 gives dx = 32.8083. PRM1oc is the factor
                         ' for "e" cells until a movement's aircraft sets it.
                         PRM1oc = 1
+                        CountProb = 0
 
                         ' EB3 is the first grid column, EB4 the last grid column and EB6 the last
                         ' grid row, and the grid starts at sheet row 11. For example, EB3 = 20,
@@ -314,10 +317,11 @@ Partial Module General
                                                 rs5.Open(strSQL, db)
                                                 If rs5.EOF Then
                                                     rs5.Close()
-                                                    ' If the type matches in neither column, the
-                                                    ' remaining movements of this pass get no row, and
-                                                    ' rs3 is closed after the loop.
-                                                    Exit While
+                                                    ' If the type matches in neither column, this
+                                                    ' movement gets no row, and the next movement is
+                                                    ' read.
+                                                    rs3.MoveNext()
+                                                    Continue While
                                                 End If
                                             End If
 
@@ -470,7 +474,8 @@ Partial Module General
                                                 rs5.Open(strSQL, db)
                                                 If rs5.EOF Then
                                                     rs5.Close()
-                                                    Exit While
+                                                    rs3.MoveNext()
+                                                    Continue While
                                                 End If
                                             End If
 
@@ -583,7 +588,7 @@ Partial Module General
                                     While Not rs3.EOF
                                         'this module includes all probability for LDUS in this case
 
-                                        If h <> 3 Then
+                                        If h = 3 Then
                                             strSQL = "SELECT [MTOW],[Wingspan] FROM [Aircraft] WHERE [ICAO_Code] = " & Chr(34) & Replace(rs3.Fields("AIRCRAFT_TYPE").Value & "", Chr(34), Chr(34) & Chr(34)) & Chr(34)
                                             rs5.Open(strSQL, db)
                                             If rs5.EOF Then
@@ -592,7 +597,8 @@ Partial Module General
                                                 rs5.Open(strSQL, db)
                                                 If rs5.EOF Then
                                                     rs5.Close()
-                                                    Exit While
+                                                    rs3.MoveNext()
+                                                    Continue While
                                                 End If
                                             End If
 
@@ -742,6 +748,7 @@ Partial Module General
                 rscount.Close()
             End If
         End With
+        App.Quit()
         dbproject.Close()
         db.Close()
     End Sub
