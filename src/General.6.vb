@@ -301,6 +301,9 @@ Partial Module General
                     rstIncProb.Fields("Foreign").Value = True
                 End If
 
+                If rstClimate.Fields("Ceiling_m").Value.ToString = "" Then
+                    GoTo ClimateEmpty
+                End If
                 ' "UNL" must be tested before CDbl, which would throw on that text. Error trapping
                 ' is off at this point. A ceiling above 1000 keeps the default "H".
                 If CStr(rstClimate.Fields("Ceiling_m").Value) = "UNL" Then
@@ -543,6 +546,12 @@ Partial Module General
                     strSAR = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID & " AND [RWY_ID] = " & QT & _
                     Replace(rstNOD.Fields("RUNWAY_ID").Value & "", QT, QT & QT) & QT
                     rstRunway.Open(strSAR, cndProjectDB, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+                    If rstRunway.EOF = True Then
+                        rstRunway.Close()
+                        rstNOD.Fields("Comment").Value = "Missing runway data."
+                        rstIncProb.CancelUpdate()
+                        GoTo LoopNext
+                    End If
                     rstRunway.MoveFirst()
                     If rstNOD.Fields("BOUND").Value = "A" Then
                         dblCritFact4Try = rstRunway.Fields("LDA").Value
@@ -799,6 +808,8 @@ ClimateEmpty:
 
 ' Also reached by the trapped errors above. It flags aircraft data and drops the AddNew row.
 LastError0:
+            On Error GoTo -1
+            On Error GoTo 0
             rstNOD.Fields("CTRL_Aircraft").Value = True
             rstNOD.Fields("Comment").Value = "Missing partial aircraft data."
             gnumbMissingNOD = gnumbMissingNOD + 1
