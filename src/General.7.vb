@@ -91,6 +91,7 @@ Partial Module General
         ' If the selection returns no RSA, the user is told and the method jumps to clean_up.
         If adorsRSA.EOF Then
             MessageBox.Show("Selected RSA has not been defined.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ExcelRSA.Quit()
             adorsRSA.Close()
             GoTo clean_up
         End If
@@ -109,6 +110,7 @@ Partial Module General
             ' not yet processed. Rows already written for earlier RSAs stay.
             If adorsRSA.Fields("RSA_file_overrun").Value = Nothing Then
                 MessageBox.Show("Geometric drawing of RSA " & gstrRSACalcTotProb & " for overruns was not found. Please verify if a drawing excel file has been created for it.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                ExcelRSA.Quit()
                 adorsRSA.Close()
                 objPB.Visible = False
                 GoTo clean_up
@@ -122,6 +124,7 @@ Partial Module General
 
             If adorsRSA.Fields("RSA_file_undershoot").Value = Nothing Then
                 MessageBox.Show("Geometric drawing of RSA " & gstrRSACalcTotProb & " for undershoots was not found. Please verify if a drawing excel file has been created for it.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                ExcelRSA.Quit()
                 adorsRSA.Close()
                 objPB.Visible = False
                 GoTo clean_up
@@ -249,7 +252,7 @@ Partial Module General
                                             M1 = M1 + LDIST_Line
                                             M2 = M2 + LDIST_Line * Total_Prob_far
                                             B3 = B3 + LDIST_Line * Total_Prob_far
-                                        Case 3
+                                        Case "3"
                                             M1 = M1 + LDIST_Line
                                             M2 = M2 + LDIST_Line * 1
                                             B3 = B3 + LDIST_Line * 1 * beta
@@ -451,7 +454,7 @@ Partial Module General
                                                 num_e_rows = num_e_rows + 1
                                                 bouIncident = True
                                             End If
-                                        Case 3
+                                        Case "3"
                                             M1 = M1 + LDIST_Line
                                             M2 = M2 + LDIST_Line * 1
                                             B3 = B3 + LDIST_Line * 1 * beta
@@ -480,7 +483,7 @@ Partial Module General
                             ' tmp_C_Far becomes the mean "e" length per column that has any
                             ' "e". Two columns with 3 and 5 "e" cells of length 10 give 80 / 2
                             ' = 40.
-                            tmp_C_Far = tmp_C_Far / num_e_rows
+                            If num_e_rows > 0 Then tmp_C_Far = tmp_C_Far / num_e_rows
                         End With
 
                         objWBTotProb.Close()
@@ -514,6 +517,7 @@ Partial Module General
                                                 strline = "SELECT [MTOW] FROM [Aircraft] WHERE [IATA_Code] = " & Chr(34) & Replace(adorsNOD.Fields("AIRCRAFT_TYPE").Value & "", Chr(34), Chr(34) & Chr(34)) & Chr(34)
                                                 adoRsMTOW.Open(strline, adoConnection)
                                                 If adoRsMTOW.EOF Then
+                                                    adoRsMTOW.Close()
                                                     Exit Do
                                                 End If
                                             End If
@@ -571,6 +575,7 @@ Partial Module General
                                                 strline = "SELECT [MTOW] FROM [Aircraft] WHERE [IATA_Code] = " & Chr(34) & Replace(adorsNOD.Fields("AIRCRAFT_TYPE").Value & "", Chr(34), Chr(34) & Chr(34)) & Chr(34)
                                                 adoRsMTOW.Open(strline, adoConnection)
                                                 If adoRsMTOW.EOF Then
+                                                    adoRsMTOW.Close()
                                                     Exit Do
                                                 End If
                                             End If
@@ -618,6 +623,7 @@ Partial Module General
                                                 strline = "SELECT [MTOW] FROM [Aircraft] WHERE [IATA_Code] = " & Chr(34) & Replace(adorsNOD.Fields("AIRCRAFT_TYPE").Value & "", Chr(34), Chr(34) & Chr(34)) & Chr(34)
                                                 adoRsMTOW.Open(strline, adoConnection)
                                                 If adoRsMTOW.EOF Then
+                                                    adoRsMTOW.Close()
                                                     Exit Do
                                                 End If
                                             End If
