@@ -137,7 +137,7 @@ Partial Module General
                     ' The runway heading is taken from the first two characters of RUNWAY_ID, so
                     ' those characters must be numeric. This check returns before any recordset is
                     ' opened, which is why the jump goes past the Close calls.
-                    If IsNumeric(Left(rsRecs.Fields("RUNWAY_ID").Value, 2)) = False Then
+                    If IsNumeric(Left(rsRecs.Fields("RUNWAY_ID").Value & "", 2)) = False Then
                         rsRecs.Fields("Comment").Value = "Missing RUNWAY_ID."
                         rsRecs.Update()
                         GoTo nextiteration
@@ -469,6 +469,11 @@ Partial Module General
                         GoTo nextargument
 
 err_nextiteration:
+                        On Error GoTo -1
+                        On Error GoTo 0
+                        adoRes1.CancelUpdate()
+                        rsRecs.Fields("CTRL_Climate").Value = True
+                        rsRecs.Fields("CTRL_Aircraft").Value = True
                         rsRecs.Fields("Comment").Value = "Missing partial Aircraft/Climate data."
                     End If
 
@@ -500,7 +505,7 @@ nextiteration:
                 End If
                 rsRWY.Open(sqlstring, adoConn, 2, 3)
 
-                rsRWY.MoveFirst()
+                If rsRWY.EOF = False Then rsRWY.MoveFirst()
 
                 ' The runways are flagged whether or not any record was actually recalculated. The
                 ' scope (all runways or one) follows the same gbolAllRWYIncProb choice that was
