@@ -9,9 +9,14 @@ Public Class NewProject
         Me.ProjectsBindingSource.EndEdit()
         Me.ProjectsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.Projects)
         Exit Sub
-' Any update error lands here. The name gets "1" appended, so "Runway" becomes "Runway1", and
+' Any update error lands here. An error other than a name in use (another row of the list holds
+' it) is shown as it is. A name in use gets "1" appended, so "Runway" becomes "Runway1", and
 ' another "1" is added on each further failure.
 Err:    Me.ProjectsBindingSource.CancelEdit()
+        If Me.ZENVIREL408_mainDataSet.Projects.Select().Count(Function(r) String.Equals(r("Project Name") & "", Project_NameTextBox.Text, StringComparison.OrdinalIgnoreCase)) < 2 Then
+            MessageBox.Show("The project could not be saved: " & Err.Description, "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         MessageBox.Show("Project name must be different than existing projects. Sugested name: " & Project_NameTextBox.Text & "1", _
         "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Project_NameTextBox.Text = Project_NameTextBox.Text & "1"
@@ -38,6 +43,9 @@ Err:    Me.ProjectsBindingSource.CancelEdit()
         If Project_NameTextBox.Text = Nothing Then
 
             MessageBox.Show("Please enter a project name.", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ElseIf Project_NameTextBox.Text.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 Then
+
+            MessageBox.Show("Project name contains characters that are not allowed in file names.", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
 
             Date_FileTextBox.Text = Date.Today
@@ -77,6 +85,7 @@ Err:    Me.ProjectsBindingSource.CancelEdit()
             gbolNewProject = True
             dlgAirportData = New AirportData
             dlgAirportData.ShowDialog(Me)
+            dlgAirportData.Dispose()
 
             Me.Close()
         End If

@@ -11,8 +11,13 @@ Public Class SaveAs
         Me.ProjectsTableAdapter.Update(Me.ZENVIREL408_mainDataSet.Projects)
         Exit Sub
 
+' An error other than a name in use (another row of the list holds it) is shown as it is.
 Errhandler:
         Me.ProjectsBindingSource.CancelEdit()
+        If Me.ZENVIREL408_mainDataSet.Projects.Select().Count(Function(r) String.Equals(r("Project Name") & "", Project_NameTextBox.Text, StringComparison.OrdinalIgnoreCase)) < 2 Then
+            MessageBox.Show("The project could not be saved: " & Err.Description, "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         MessageBox.Show("Project name must be different than existing projects. Sugested name: " & Project_NameTextBox.Text & "1", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
         ' The suggested name adds "1"; the database checks it again when the project is created.
         Project_NameTextBox.Text = Project_NameTextBox.Text & "1"
@@ -62,6 +67,9 @@ Errhandler:
         ' In VB an empty string equals Nothing, so an empty name also stops here.
         If Project_NameTextBox.Text = Nothing Then
             MessageBox.Show("Please enter a project name.", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        ElseIf Project_NameTextBox.Text.IndexOfAny(IO.Path.GetInvalidFileNameChars()) >= 0 Then
+            MessageBox.Show("Project name contains characters that are not allowed in file names.", "Database requirement", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         Else
             Date_FileTextBox.Text = Date.Today
