@@ -40,6 +40,7 @@ Public Class ProjectList
     Private Sub ComboBox1_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedValueChanged
         ' Setting DataSource in Load raises this event, so the labels show the first project
         ' as soon as the dialog opens. Each column read requires a selected row.
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         lblAirportName.Text = ComboBox1.SelectedItem("Airport Name")
         lblAirportCode.Text = ComboBox1.SelectedItem("Airport Code")
         lblAirportLocation.Text = ComboBox1.SelectedItem("Airport Location")
