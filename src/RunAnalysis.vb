@@ -111,6 +111,8 @@ Public Class RunAnalysis
                 If adoRS.EOF = False Then
                     result = MessageBox.Show("There are results already computed for this project. Overwrite existing results?", "Project Analysis", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                     If result = Windows.Forms.DialogResult.No Then
+                        adoRS.Close()
+                        adoDB.Close()
                         Exit Sub
                     Else 'delete records from respective table
                         DeleteRecordsNODProb()
@@ -220,6 +222,8 @@ Public Class RunAnalysis
             If adoRS.EOF = False Then
                 result = MessageBox.Show("There are results already computed for this project. Overwrite existing results?", "Project Analysis", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If result = Windows.Forms.DialogResult.No Then
+                    adoRS.Close()
+                    adoDB.Close()
                     Exit Sub
                 Else 'delete records from respective table
                     DeleteRecordsTotProb()
@@ -268,6 +272,8 @@ Public Class RunAnalysis
             If adoRS.EOF = False Then
                 result = MessageBox.Show("There are results already computed for this project. Overwrite existing results?", "Project Analysis", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If result = Windows.Forms.DialogResult.No Then
+                    adoRS.Close()
+                    adoDB.Close()
                     Exit Sub
                 Else 'delete records from respective table
                     DeleteRecordsTotProbRisk()
