@@ -146,7 +146,7 @@ Public Class ViewOperations
                 End If
                 ' HDR=yes takes the first sheet row as field names, which the Fields lookups below
                 ' rely on. IMEX=1 reads mixed-type columns as text.
-                .ConnectionString = "Data Source=" & OpenFileDialog1.FileName & ";Extended Properties=" & Chr(34) & "Excel 8.0;HDR=yes;IMEX=1" & Chr(34) & ";"
+                .ConnectionString = "Data Source=" & OpenFileDialog1.FileName & ";Extended Properties=" & Chr(34) & If(OpenFileDialog1.FileName.EndsWith("xls"), "Excel 8.0", "Excel 12.0 Xml") & ";HDR=yes;IMEX=1" & Chr(34) & ";"
                 .Open()
             End With
 
@@ -189,7 +189,7 @@ Public Class ViewOperations
                                 FileRS.Close()
                                 TempFileConnection.Close()
 
-                                TempNODFinalRst.Update()
+                                TempNODFinalRst.CancelUpdate()
                                 oProgress.Visible = False
                                 GoTo ExitSub
                             End If
@@ -199,7 +199,7 @@ Public Class ViewOperations
                                 FileRS.Close()
                                 TempFileConnection.Close()
 
-                                TempNODFinalRst.Update()
+                                TempNODFinalRst.CancelUpdate()
                                 oProgress.Visible = False
                                 GoTo ExitSub
                             End If
@@ -234,6 +234,7 @@ Public Class ViewOperations
 ExitSub:
         TempNODFinalRst.Close()
         DBProjectConnection.Close()
+        DBMainConnection.Close()
 
         Dim StrProjectConnectionString As String
         StrProjectConnectionString = GetConnectionStringProjectDatabase()

@@ -51,8 +51,8 @@ Public Class ExcelInputTests
         f.cmdImportNOD.PerformClick()
         Assert.Contains(Messages, Function(m) m.Contains("not in the required format"))
         Assert.Equal("12", Query(gdbproject, "SELECT RUNWAY_ID FROM NOD_Final WHERE USER_ID = 'B1'").Rows(0)(0))
-        Assert.Empty(Query(gdbproject, "SELECT * FROM NOD_Final WHERE USER_ID <> 'B1' AND RUNWAY_ID IS NOT NULL").Rows)
-        Assert.Equal(2, f.DataGridView1.RowCount)
+        Assert.Empty(Query(gdbproject, "SELECT * FROM NOD_Final WHERE USER_ID <> 'B1'").Rows)
+        Assert.Equal(1, f.DataGridView1.RowCount)
 
         f.cmdCreateNew.PerformClick()
         PickFile(f.OpenFileDialog1, strGood)
