@@ -140,7 +140,7 @@ Public Class ViewWeather
                 End If
                 ' HDR=yes takes the first sheet row as field names, which the Fields lookups below
                 ' must match. IMEX=1 reads mixed-type columns as text.
-                .ConnectionString = "Data Source=" & OpenFileDialog1.FileName & ";" & "Extended Properties=""Excel 8.0;HDR=yes;IMEX=1"";"
+                .ConnectionString = "Data Source=" & OpenFileDialog1.FileName & ";" & "Extended Properties=""" & If(OpenFileDialog1.FileName.EndsWith("xls"), "Excel 8.0", "Excel 12.0 Xml") & ";HDR=yes;IMEX=1"";"
                 .Open()
             End With
             rs_excel = New ADODB.Recordset
@@ -210,6 +210,7 @@ FINISH:
 
         rs_NOD.Close()
         rsa_conn_project.Close()
+        rsa_conn_main.Close()
 
         connstring = GlobalVariables.GetConnectionStringProjectDatabase
         Dim strClimateTable As String = "Climate"
