@@ -508,8 +508,8 @@ Partial Module General
                                     Do While adorsNOD.EOF = False
                                         If integertypeissue <> 3 Then
                                             ' MTOW is looked up by ICAO code first, then by IATA
-                                            ' code. If neither matches, the NOD loop ends and
-                                            ' the remaining NODs of this bound get no row.
+                                            ' code. If neither matches, this NOD gets no row and
+                                            ' the next NOD of this bound is read.
                                             strline = "SELECT [MTOW] FROM [Aircraft] WHERE [ICAO_Code] = " & Chr(34) & Replace(adorsNOD.Fields("AIRCRAFT_TYPE").Value & "", Chr(34), Chr(34) & Chr(34)) & Chr(34)
                                             adoRsMTOW.Open(strline, adoConnection)
                                             If adoRsMTOW.EOF Then
@@ -518,7 +518,8 @@ Partial Module General
                                                 adoRsMTOW.Open(strline, adoConnection)
                                                 If adoRsMTOW.EOF Then
                                                     adoRsMTOW.Close()
-                                                    Exit Do
+                                                    adorsNOD.MoveNext()
+                                                    Continue Do
                                                 End If
                                             End If
                                             ' With no "e" cells tmp_C_Far is 0 and the weight is
@@ -576,7 +577,8 @@ Partial Module General
                                                 adoRsMTOW.Open(strline, adoConnection)
                                                 If adoRsMTOW.EOF Then
                                                     adoRsMTOW.Close()
-                                                    Exit Do
+                                                    adorsNOD.MoveNext()
+                                                    Continue Do
                                                 End If
                                             End If
                                             If tmp_C_Far = 0 Then
@@ -624,7 +626,8 @@ Partial Module General
                                                 adoRsMTOW.Open(strline, adoConnection)
                                                 If adoRsMTOW.EOF Then
                                                     adoRsMTOW.Close()
-                                                    Exit Do
+                                                    adorsNOD.MoveNext()
+                                                    Continue Do
                                                 End If
                                             End If
                                             If tmp_C_Far = 0 Then
