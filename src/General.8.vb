@@ -150,6 +150,7 @@ Partial Module General
 
             MessageBox.Show("Selected RSA has not been defined.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             recRWYProb.Close()
+            xls.Quit()
 
         Else
 
@@ -170,6 +171,7 @@ Partial Module General
                 If recRWYProb.Fields("RSA_file_overrun").Value = Nothing Then
                     MessageBox.Show("Geometric drawing of RSA " & gstrRSACalcTotProb & " for overruns was not found. Please verify if a drawing excel file has been created for it.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     recRWYProb.Close()
+                    xls.Quit()
                     LcPB1.Visible = False
                     GoTo CloseDB
                 End If
@@ -189,6 +191,7 @@ Partial Module General
                 If recRWYProb.Fields("RSA_file_undershoot").Value = Nothing Then
                     MessageBox.Show("Geometric drawing of RSA " & gstrRSACalcTotProb & " for undershoots was not found. Please verify if a drawing excel file has been created for it.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     recRWYProb.Close()
+                    xls.Quit()
                     LcPB1.Visible = False
                     GoTo CloseDB
                 End If
@@ -439,16 +442,16 @@ Partial Module General
                                         Chr(34) & Replace("" & LcRNOD.Fields("AIRCRAFT_TYPE").Value, Chr(34), Chr(34) & Chr(34)) & Chr(34), gdbmain)
 
                                     ' The aircraft type is tried first as an ICAO code, then as an
-                                    ' IATA code. If neither matches, Exit Do ends the flight loop,
-                                    ' so that flight and every later flight of this incident get
-                                    ' no row.
+                                    ' IATA code. If neither matches, that flight gets no row and
+                                    ' the next flight of this incident is read.
                                     If LcRM1.EOF Then
                                         LcRM1.Close()
                                         LcRM1.Open("SELECT [MTOW],[Wingspan] FROM [Aircraft] WHERE [IATA_Code] = " & _
                                             Chr(34) & Replace("" & LcRNOD.Fields("AIRCRAFT_TYPE").Value, Chr(34), Chr(34) & Chr(34)) & Chr(34), gdbmain)
                                         If LcRM1.EOF Then
                                             LcRM1.Close()
-                                            Exit Do
+                                            LcRNOD.MoveNext()
+                                            Continue Do
                                         End If
                                     End If
 
@@ -640,7 +643,8 @@ nov:
                                         Chr(34) & Replace("" & LcRNOD.Fields("AIRCRAFT_TYPE").Value, Chr(34), Chr(34) & Chr(34)) & Chr(34), gdbmain)
                                         If LcRM1.EOF Then
                                             LcRM1.Close()
-                                            Exit Do
+                                            LcRNOD.MoveNext()
+                                            Continue Do
                                         End If
                                     End If
 
@@ -770,7 +774,6 @@ nob:
                                 LcRNOD.MoveFirst()
                                 Do Until LcRNOD.EOF
 
-                                    If iLcR = 3 Then GoTo nou
                                     LcRM1.Open("SELECT [MTOW],[Wingspan] FROM [Aircraft] WHERE [ICAO_Code] = " & _
                                         Chr(34) & Replace("" & LcRNOD.Fields("AIRCRAFT_TYPE").Value, Chr(34), Chr(34) & Chr(34)) & Chr(34), gdbmain)
 
@@ -780,7 +783,8 @@ nob:
                                             Chr(34) & Replace("" & LcRNOD.Fields("AIRCRAFT_TYPE").Value, Chr(34), Chr(34) & Chr(34)) & Chr(34), gdbmain)
                                         If LcRM1.EOF Then
                                             LcRM1.Close()
-                                            Exit Do
+                                            LcRNOD.MoveNext()
+                                            Continue Do
                                         End If
                                     End If
 
@@ -794,7 +798,6 @@ nob:
 
                                     LcRM1.Close()
 
-nou:
                                     ' Reset for every flight, as in the LDOR block.
                                     LcAF_Sum(iLcR) = 0 '
 
