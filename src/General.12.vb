@@ -482,6 +482,9 @@ Partial Module General
                                 End If
 
                                 '****compute rest of Incursion_Frequency fields using Climate table
+                                If (Climate.Fields("Ceiling_m").Value).ToString = "" Then
+                                    GoTo Climateerror
+                                End If
                                 If CStr(Climate.Fields("Ceiling_m").Value) = "UNL" Then
                                     ' "UNL" and any ceiling above 2500 both stay in the baseline
                                     ' "H" with no indicator set.
@@ -1082,7 +1085,7 @@ nextNOD_FinalRec:
                     sql = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID & " AND [RWY_ID] = """ & Replace(gstrRWYCalcIncProb, """", """""") & """"
                 End If
                 RWY_Characteristics.Open(sql, cnxnMain, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-                RWY_Characteristics.MoveFirst()
+                If Not RWY_Characteristics.EOF Then RWY_Characteristics.MoveFirst()
                 Do Until RWY_Characteristics.EOF
                     RWY_Characteristics.Fields("CTRL_IncProb").Value = True
                     RWY_Characteristics.Update()
