@@ -50,6 +50,32 @@ Public Class AnalysisTests
         Assert.Equal(2, Query(MainDb, "SELECT * FROM RWY_Characteristics WHERE CTRL_IncProb <> 0").Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub FrequencyStepFlagsEachOperationWithPartialDataAndTakesAnOperationOnARunwayNotInTheProject()
+        Reset()
+        MakeAnalysisProject()
+        ' The DH8D (two operations) lacks its MTOW, the 20:00 weather its ceiling, and the B738
+        ' arrival lands on a runway the project does not hold.
+        Dim cn As New ADODB.Connection
+        cn.Open(gdbmainname)
+        cn.Execute("UPDATE Aircraft SET MTOW = NULL WHERE ICAO_Code = ""DH8D""")
+        cn.Close()
+        cn.Open(gdbproject)
+        cn.Execute("UPDATE Climate SET Ceiling_m = NULL WHERE HOUR([DateTime]) = 20")
+        cn.Execute("UPDATE NOD_Final SET RUNWAY_ID = ""18"" WHERE AIRCRAFT_TYPE = ""B738"" AND BOUND = ""A""")
+        cn.Close()
+        Dim frm As New RunAnalysis
+        frm.Show()
+        Dim dtProb = RunFrequency(frm)
+        frm.Close()
+
+        Assert.Equal({"18"}, dtProb.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("RUNWAY_ID"))).ToArray())
+        Assert.Equal(0.54, CDbl(dtProb.Rows(0)("CriticalityFactor")), 6)
+        Dim dtNOD = Query(gdbproject, "SELECT AIRCRAFT_TYPE, Comment FROM NOD_Final WHERE CTRL_Aircraft <> 0 OR CTRL_Climate <> 0 ORDER BY NOD_ID")
+        Assert.Equal({"DH8D: Missing partial aircraft data.", "DH8D: Missing partial aircraft data.", "B738: Missing partial climate data.", "ZZZZ: "},
+                     dtNOD.Rows.Cast(Of DataRow).Select(Function(r) r("AIRCRAFT_TYPE") & ": " & r("Comment")).ToArray())
+    End Sub
+
     Private Function OffRSATotal(ByVal intCells As Integer) As DataTable
         Reset()
         MakeAnalysisProject(intCells)
