@@ -173,9 +173,8 @@ Partial Module General
             ' literal.
             sql = "SELECT * FROM [NOD_Final] WHERE [RUNWAY_ID] = """ & Replace(gstrRWYCalcIncProb, """", """""") & """"
         End If
-        ' Cursor type 0 is forward-only and lock type 3 is optimistic, so fields can be edited and
-        ' written back with Update.
-        NOD_Final.Open(sql, cnxnProject, 0, 3) 'read write mode
+        ' The optimistic lock lets fields be edited and written back with Update.
+        NOD_Final.Open(sql, cnxnProject, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic) 'read write mode
 
         ' If no operations match, nothing is written and the runways are not marked.
         If NOD_Final.EOF Then
@@ -195,7 +194,7 @@ Partial Module General
 
                 ' The whole table is opened only to append rows through AddNew; no existing row is
                 ' read.
-                NOD_Probabilities.Open("[NOD_Probabilities]", cnxnProject, 0, 3)
+                NOD_Probabilities.Open("[NOD_Probabilities]", cnxnProject, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
                 Dim myProgressBar As New ProgressBar()
                 Dim numprog As Integer
                 Dim PesConstant As Integer

@@ -400,10 +400,10 @@ Partial Module General
 
         'write to access table "Project_Probresults" 20 06 30
         sql = "SELECT * FROM [Airport_ProbResults] WHERE [Project ID] = " & gnumprojectID
-        ' Cursor 2 and lock 3 give an updatable recordset. An existing row for the project is
+        ' The recordset is updatable. An existing row for the project is
         ' updated in place, otherwise one is added, so the table holds one row per project from
         ' this routine.
-        rs2.Open(sql, db, 2, 3)
+        rs2.Open(sql, db, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         If rs2.EOF Then
             rs2.AddNew()
         End If

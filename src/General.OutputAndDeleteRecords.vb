@@ -254,7 +254,7 @@ Skipper0:
             End If
 
             'Save as filename defined above
-            objExcel.ActiveWorkbook.SaveAs(System.Windows.Forms.Application.StartupPath + "\My RSA Projects\" + gstrprojectfolder + "\" + strFileName, 56)
+            objExcel.ActiveWorkbook.SaveAs(System.Windows.Forms.Application.StartupPath + "\My RSA Projects\" + gstrprojectfolder + "\" + strFileName, Excel.XlFileFormat.xlExcel8)
 
             objExcel.Visible = False
 
@@ -441,7 +441,7 @@ NextRunway:
 
 
         '8 - Save the Excel workbook
-        objExcel.ActiveWorkbook.SaveAs(System.Windows.Forms.Application.StartupPath + "\My RSA Projects\" + gstrprojectfolder + "\Missing Data.xlsx", 51)
+        objExcel.ActiveWorkbook.SaveAs(System.Windows.Forms.Application.StartupPath + "\My RSA Projects\" + gstrprojectfolder + "\Missing Data.xlsx", Excel.XlFileFormat.xlOpenXMLWorkbook)
 
         '9 - Close the mdb connection
         cn.Close()

@@ -454,12 +454,12 @@ nexttype3:
                             ' NODexist is set before SaveAs, so the flag marks that a save was
                             ' attempted and a workbook whose save failed is still shown.
                             NODexist = True
-                            ' 56 is the Excel 97-2003 format and 51 is the xlsx format. The test is
+                            ' A name ending in "xls" is saved in the Excel 97-2003 format. The test is
                             ' case-sensitive, so a name ending in upper-case XLS is saved as xlsx.
                             If frmMain.SaveFileDialog1.FileName.EndsWith("xls") = True Then
-                                ExcelApp.ActiveWorkbook.SaveAs(frmMain.SaveFileDialog1.FileName, 56)
+                                ExcelApp.ActiveWorkbook.SaveAs(frmMain.SaveFileDialog1.FileName, Excel.XlFileFormat.xlExcel8)
                             Else
-                                ExcelApp.ActiveWorkbook.SaveAs(frmMain.SaveFileDialog1.FileName, 51)
+                                ExcelApp.ActiveWorkbook.SaveAs(frmMain.SaveFileDialog1.FileName, Excel.XlFileFormat.xlOpenXMLWorkbook)
                             End If
                             ExcelApp.Visible = False
                         Catch ex As Exception
@@ -474,7 +474,7 @@ nexttype3:
                 Else
                     Try
                         NODexist = True
-                        ExcelApp.ActiveWorkbook.SaveAs(Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder & "\" & strExcelFile, 51)
+                        ExcelApp.ActiveWorkbook.SaveAs(Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder & "\" & strExcelFile, Excel.XlFileFormat.xlOpenXMLWorkbook)
                         ExcelApp.Visible = False
                     Catch ex As Exception
                         MessageBox.Show("The histogram output for RWY " & rsRWY.Fields("RWY_ID").Value & " could not be saved." & vbCrLf & ex.Message, "Save failed", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -100,7 +100,7 @@ Partial Module General
 
             ' The table is opened with a forward-only cursor and optimistic lock so AddNew and
             ' Update can append. Existing rows are not removed here, so each run adds rows.
-            rst_RSA_Prob.Open("[RSA_Probabilities]", conproject, 0, 3)
+            rst_RSA_Prob.Open("[RSA_Probabilities]", conproject, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
             ' velmaxg is fixed at 0, so PF = 1 / (0 + 1) = 1 and Thres_Profile = 1 / (0.01 * (15 -
             ' 15) + 1) = 1. Both multipliers leave the widths unchanged.
             velmaxg = 0
@@ -124,7 +124,7 @@ Partial Module General
             For RSACalc_num = 1 To 3
                 rstSQL = "SELECT * FROM [Location_Probability_Model_Parameters] WHERE [Incident] = """ & strln(RSACalc_num) & """"
                 ' Only the first parameter row for the incident type is used.
-                rst_location_probaux.Open(rstSQL, con, -1, -1)
+                rst_location_probaux.Open(rstSQL, con, ADODB.CursorTypeEnum.adOpenUnspecified, ADODB.LockTypeEnum.adLockUnspecified)
                 rst_location_probaux.MoveFirst()
                 Ax = rst_location_probaux.Fields("x_a_Raw").Value
                 Bx = rst_location_probaux.Fields("x_b_Raw").Value
@@ -537,11 +537,11 @@ Partial Module General
         ' The flag selection comes from gbolAllRSATotProb and gstrRSACalcTotProb.
         If (gbolAllRSATotProb) Then
             rstSQL = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID
-            ' A dynamic cursor with optimistic lock (2, 3) lets the flag be updated in place.
-            rstac.Open(rstSQL, con, 2, 3)
+            ' A dynamic cursor with optimistic lock lets the flag be updated in place.
+            rstac.Open(rstSQL, con, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         Else
             rstSQL = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumprojectID & " AND [RWY_ID] = ?"
-            rstac.Open(NewSqlCommand(con, rstSQL, gstrRSACalcTotProb), , 2, 3)
+            rstac.Open(NewSqlCommand(con, rstSQL, gstrRSACalcTotProb), , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         End If
 
         rstac.MoveFirst()

@@ -91,7 +91,7 @@ Partial Module General
         End If
 
         'Open recordset for query
-        rsRecs.Open(sqlstring, adoConn1, 0, 3)
+        rsRecs.Open(sqlstring, adoConn1, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
         If rsRecs.EOF = True Then
             MessageBox.Show("NOD table has no tower records.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
@@ -99,13 +99,13 @@ Partial Module General
             ' Project Characteristics
 
             sqlstring = "SELECT * FROM [Project_Characteristics] WHERE [Project ID] = " & CStr(gnumprojectID)
-            adoRes2.Open(sqlstring, adoConn, 2, 3)
+            adoRes2.Open(sqlstring, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If adoRes2.EOF = True Then
                 MessageBox.Show("Project_Characteristics table has no records.", "Data required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
                 adoRes2.MoveFirst()
 
-                adoRes1.Open("[NOD_Probabilities]", adoConn1, 0, 3)
+                adoRes1.Open("[NOD_Probabilities]", adoConn1, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
                 progress_bar = New ProgressBar
                 rsRecs.MoveFirst()
                 i = 0
@@ -503,7 +503,7 @@ nextiteration:
                 Else
                     sqlstring = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & CStr(gnumprojectID) & " AND [RWY_ID] = " & ControlChars.Quote & Replace(gstrRWYCalcIncProb, ControlChars.Quote, ControlChars.Quote & ControlChars.Quote) & ControlChars.Quote
                 End If
-                rsRWY.Open(sqlstring, adoConn, 2, 3)
+                rsRWY.Open(sqlstring, adoConn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
                 If rsRWY.EOF = False Then rsRWY.MoveFirst()
 

@@ -73,7 +73,7 @@ Public Class RSALayout
             ' Drawings folder because only the file name is stored, and Open Layout looks for it
             ' there.
             With xlApp.ActiveWorkbook
-                .SaveAs(Filename:=System.Windows.Forms.Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder & "\" & "RSA Drawings\" & Me.RSA_file_overrunTextBox.Text, FileFormat:=51)
+                .SaveAs(Filename:=System.Windows.Forms.Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder & "\" & "RSA Drawings\" & Me.RSA_file_overrunTextBox.Text, FileFormat:=Excel.XlFileFormat.xlOpenXMLWorkbook)
             End With
 
         End If
@@ -155,7 +155,7 @@ Public Class RSALayout
             ' Drawings folder because only the file name is stored, and Open Layout looks for it
             ' there.
             With xlApp.ActiveWorkbook
-                .SaveAs(Filename:=System.Windows.Forms.Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder & "\" & "RSA Drawings\" & Me.RSA_file_undershootTextBox.Text, FileFormat:=51)
+                .SaveAs(Filename:=System.Windows.Forms.Application.StartupPath & "\My RSA Projects\" & gstrprojectfolder & "\" & "RSA Drawings\" & Me.RSA_file_undershootTextBox.Text, FileFormat:=Excel.XlFileFormat.xlOpenXMLWorkbook)
             End With
 
         End If
@@ -304,9 +304,8 @@ Public Class RSALayout
         ' The size is at least 1, so an empty id still gives a valid parameter length, and Nothing
         ' is sent as an empty string.
         command.Parameters.Append(command.CreateParameter("RWY_ID", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(strRSA)), If(strRSA, "")))
-        ' A cursor type of 2 (adOpenDynamic) and a lock type of 3 (adLockOptimistic) make the
-        ' recordset updatable.
-        recordset.Open(command, , 2, 3)
+        ' The dynamic cursor and optimistic lock make the recordset updatable.
+        recordset.Open(command, , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
         ' With no matching row for the opposite end, nothing is written.
         If recordset.EOF = False Then

@@ -134,10 +134,9 @@ Errhandler:
             rsold = CreateObject("ADODB.Recordset")
             rsnew = CreateObject("ADODB.Recordset")
             strSQL = "SELECT * FROM [Project_Characteristics] WHERE [Project ID] = " & gnumoldprojectID
-            ' 2 = adOpenDynamic and 3 = adLockOptimistic. The new recordset uses 0 =
-            ' adOpenForwardOnly because it only appends rows.
-            rsold.Open(strSQL, cnWork, 2, 3)
-            rsnew.Open("[Project_Characteristics]", cnWork, 0, 3)
+            ' The new recordset is forward-only because it only appends rows.
+            rsold.Open(strSQL, cnWork, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+            rsnew.Open("[Project_Characteristics]", cnWork, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
 
             ' ************************ This part replaces record from old project to new project
             'Project_Characteristics Table
@@ -159,8 +158,8 @@ Errhandler:
 
             'RWY_Characteristics Table
             strSQL = "SELECT * FROM [RWY_Characteristics] WHERE [Project ID] = " & gnumoldprojectID
-            rsold.Open(strSQL, cnWork, 2, 3)
-            rsnew.Open("[RWY_Characteristics]", cnWork, 0, 3)
+            rsold.Open(strSQL, cnWork, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+            rsnew.Open("[RWY_Characteristics]", cnWork, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
 
             ' Every runway row of the old project is copied under the new ID; zero rows adds
             ' nothing.
