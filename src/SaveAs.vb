@@ -140,19 +140,21 @@ Errhandler:
 
             ' ************************ This part replaces record from old project to new project
             'Project_Characteristics Table
-            rsnew.AddNew()
-            ' Only the first matching row is copied; with no match, reading rsold at EOF raises an
-            ' error.
-            rsnew.Fields("Project ID").Value = gnumprojectID
-            rsnew.Fields("Airport_Hub").Value = rsold.Fields("Airport_Hub").Value
-            rsnew.Fields("Airport_Commuter_Op").Value = rsold.Fields("Airport_Commuter_Op").Value
-            rsnew.Fields("Airport_Elevation").Value = rsold.Fields("Airport_Elevation").Value
-            rsnew.Fields("Airport_SignificantTerrain").Value = rsold.Fields("Airport_SignificantTerrain").Value
-            rsnew.Fields("Growth").Value = rsold.Fields("Growth").Value
-            rsnew.Fields("TLS").Value = rsold.Fields("TLS").Value
-            rsnew.Fields("Apt_Annual_Volume").Value = rsold.Fields("Apt_Annual_Volume").Value
-            rsnew.Fields("Analyst").Value = rsold.Fields("Analyst").Value
-            rsnew.Update()
+            ' Only the first matching row is copied; an old project with no row gives the new one
+            ' none, as with the runways below.
+            If Not rsold.EOF Then
+                rsnew.AddNew()
+                rsnew.Fields("Project ID").Value = gnumprojectID
+                rsnew.Fields("Airport_Hub").Value = rsold.Fields("Airport_Hub").Value
+                rsnew.Fields("Airport_Commuter_Op").Value = rsold.Fields("Airport_Commuter_Op").Value
+                rsnew.Fields("Airport_Elevation").Value = rsold.Fields("Airport_Elevation").Value
+                rsnew.Fields("Airport_SignificantTerrain").Value = rsold.Fields("Airport_SignificantTerrain").Value
+                rsnew.Fields("Growth").Value = rsold.Fields("Growth").Value
+                rsnew.Fields("TLS").Value = rsold.Fields("TLS").Value
+                rsnew.Fields("Apt_Annual_Volume").Value = rsold.Fields("Apt_Annual_Volume").Value
+                rsnew.Fields("Analyst").Value = rsold.Fields("Analyst").Value
+                rsnew.Update()
+            End If
             rsnew.Close()
             rsold.Close()
 

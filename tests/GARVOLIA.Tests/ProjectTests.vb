@@ -185,6 +185,22 @@ Public Class ProjectTests
         Assert.Equal("120.0|40000|Ann", Scalar("SELECT Airport_Elevation || '|' || Apt_Annual_Volume || '|' || Analyst FROM Project_Characteristics WHERE [Project ID] = " & gnumprojectID))
         Assert.Equal(9000.0, Scalar("SELECT ASDA FROM RWY_Characteristics WHERE RWY_ID = '18' AND [Project ID] = " & gnumprojectID))
         Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM RWY_Characteristics"))
+        ' A name in use is refused before anything is copied; a project with no characteristics row
+        ' gives the new one none, and its runways are still copied.
+        Dim lngGamma As Long = CLng(gnumprojectID)
+        Call Scalar("DELETE FROM Project_Characteristics WHERE [Project ID] = " & lngGamma)
+        Dim g As New SaveAs
+        g.Show()
+        g.Project_NameTextBox.Text = "ALPHA"
+        g.cmdCreateProject.PerformClick()
+        Assert.Contains("Database requirement: Project name must be different than existing projects. Sugested name: ALPHA1", Messages)
+        Assert.Equal(lngGamma, CLng(gnumprojectID))
+        g.Project_NameTextBox.Text = "Delta"
+        WhenShown(Of AirportData)(Sub(a) Later(a, Sub() a.cmdDone.PerformClick()))
+        g.cmdCreateProject.PerformClick()
+        Assert.Equal("Delta.mdb", Scalar("SELECT [File Name] FROM Projects WHERE [Project ID] = " & gnumprojectID))
+        Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM Project_Characteristics WHERE [Project ID] = " & gnumprojectID))
+        Assert.Equal(9000.0, Scalar("SELECT ASDA FROM RWY_Characteristics WHERE RWY_ID = '18' AND [Project ID] = " & gnumprojectID))
     End Sub
 
     <Fact>
